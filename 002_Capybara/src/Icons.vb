@@ -1,0 +1,28 @@
+Public Class Icons
+
+    Private Sub OK_Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.Close()
+    End Sub
+
+    Private Sub Cancel_Button_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
+        Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.Close()
+    End Sub
+
+
+    Private Sub Icons_lsv_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Icons_lsv.SelectedIndexChanged
+        Try
+            Dim value As String
+            Dim valuetext As String
+            ' Deselecting also raises this event with no items, so this index throws; the
+            ' exception is caught and the previous path stays.
+            valuetext = Icons_lsv.SelectedItems(0).Text
+            ' "Steam Power" gives ui\techs\steam_power\steam_power.
+            value = "ui\techs\" & valuetext.Replace(" ", "_").ToLower & "\" & valuetext.Replace(" ", "_").ToLower
+            URL_txt.Text = value
+        Catch ex As Exception
+
+        End Try
+    End Sub
+End Class
