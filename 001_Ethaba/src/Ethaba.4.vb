@@ -6,27 +6,10 @@ Partial Public Class Ethaba
 
     'DECLARE OUR VARIABES
     '---------------------------------------------------------
-    Public HighlightColour, CommentColour, VarColour, KeyColour,
-        SubColour As Color
-
-    Public FunWait, FunRClick, FunLClick, FunType, FunURL, FunOpen,
-        FunDelDir, FunDelObj, FunCreDir, FunMovCur, FunKeys, FunDrag,
-        FunClip, FunNotClip, FunClipCon, FunNotClipCon,
-        FunDoCopy, FunDoPaste, FunPlaySound, CommentsMarker As String
-
-    Public KeyEnter, KeyDelete, KeyPrint, KeyEscape,
-        KeyEnd, KeyBackspace, KeyHome, KeyArLeft,
-        KeyArRight, KeyArUp, KeyArDown, KeyCaps,
-        KeyBreak, KeyPageDn, KeyPageUp, KeyF1,
-        KeyF2, KeyF3, KeyF4, KeyF5,
-        KeyF6, KeyF7, KeyF8, KeyF9,
-        KeyF10, KeyF11, KeyF12 As String
 
 
     'ADDING VARIABLES FOR MOUSE PROGRAMMING
     '------------------------------------------
-    Public Declare Auto Function SetCursorPos Lib "User32.dll" (ByVal X As Integer, ByVal Y As Integer) As Long
-    Public Declare Sub mouse_event Lib "user32" (ByVal dwFlags As Long, ByVal dx As Long, ByVal dy As Long, ByVal cButtons As Long, ByVal dwExtraInfo As Long)
 
     'WRITE MESSAGE TO FILE
     '------------------------------------------------------------

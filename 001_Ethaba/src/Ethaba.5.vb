@@ -18,11 +18,6 @@ Partial Public Class Ethaba
 
     'Importing dll files to script the mouse.
 
-    Public Declare Auto Function SetCursorPos Lib "User32.dll" (ByVal X As Integer, ByVal Y As Integer) As Long
-    ''' <summary>
-    ''' Used below with flag &amp;H2 for left-button down and &amp;H4 for left-button up.
-    ''' </summary>
-    Public Declare Sub mouse_event Lib "user32" (ByVal dwFlags As Long, ByVal dx As Long, ByVal dy As Long, ByVal cButtons As Long, ByVal dwExtraInfo As Long)
 
 #Region "Doing It"
 

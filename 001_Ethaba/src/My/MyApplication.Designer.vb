@@ -1,0 +1,23 @@
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.IsSingleInstance = False
+            Me.EnableVisualStyles = True
+            Me.SaveMySettingsOnExit = True
+            Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = My.Forms.Ethaba
+        End Sub
+
+        Protected Overrides Sub OnCreateSplashScreen()
+            Me.SplashScreen = My.Forms.EthabaSplash
+        End Sub
+
+    End Class
+
+End Namespace
