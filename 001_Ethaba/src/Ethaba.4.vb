@@ -249,6 +249,8 @@ Partial Public Class Ethaba
     'STOP EXECUTIONN
     '----------------------------------------------------------------------------------------------------------------------
     Sub ProStop()
+        ' The editor gets the pane's height back only from a run that took it.
+        If Running Then Code_rtf.Height += Debug_txt.Height
         PlayStop_pic.Image = My.Resources.PlayButton
         PlayStop_pic.ToolTipText = "Run (F5)"
         Running = False
@@ -259,7 +261,6 @@ Partial Public Class Ethaba
 
         Me.TopMost = False
         Debug_txt.Hide()
-        Code_rtf.Height += Debug_txt.Height
     End Sub
 
     'PLAY/STOP BUTTON

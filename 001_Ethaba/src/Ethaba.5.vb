@@ -37,11 +37,10 @@ Partial Public Class Ethaba
             If Not Command.Length = 0 Then
 
                 'If the command contains a comment marker or command line...
-                Dim ActionWord As String = Command.Substring(0, CharacterIncount)
+                Dim ActionWord As String = Command.Substring(0, Math.Min(CharacterIncount, Command.Length))
                 ' Only the first CharacterIncount characters are tested, so a command name longer
                 ' than CharacterIncount can never match, and it must start within that span. A
-                ' line shorter than CharacterIncount throws in Substring and ends in the Catch
-                ' below.
+                ' shorter line is tested whole.
                 If ActionWord.Contains(CommentsMarker) Then
                     ' Comment lines are skipped at once instead of waiting for a timer tick. C
                     ' moves to the next line and wraps to 0 after the last; e.g. with LineCount =
