@@ -504,8 +504,9 @@ Partial Public Class Ethaba
         ' becomes the current tick count (100-nanosecond units), and VarTime becomes the current
         ' date and time in the culture's default format.
         Dim FirstReplace = input.Replace(VarNum, CStr(Now.Ticks)).Replace(VarTime, CStr(Now)).Replace(VarUser, SystemInformation.UserName)
-        ' Without text on the clipboard, the VarClip placeholder stays in the line literally.
-        If dataOb.GetDataPresent(DataFormats.Text) Then
+        ' Without text on the clipboard, the VarClip placeholder stays in the line literally. An
+        ' empty clipboard gives no data object at all.
+        If dataOb IsNot Nothing AndAlso dataOb.GetDataPresent(DataFormats.Text) Then
             Return FirstReplace.Replace(VarClip, CStr(dataOb.GetData(DataFormats.Text)))
         Else
             Return FirstReplace

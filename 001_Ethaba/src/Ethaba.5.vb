@@ -75,7 +75,7 @@ Partial Public Class Ethaba
                 ElseIf ActionWord.Contains(FunClip) Or ActionWord.Contains(FunClip.ToLower) Then
                     Dim VarElement As String = Command.Replace(FunClip & "(", "").Replace(")", "").Replace(FunClip.ToLower & "(", "")
                     Dim iData As IDataObject = Clipboard.GetDataObject
-                    If iData.GetDataPresent(DataFormats.Text) = True Then
+                    If iData IsNot Nothing AndAlso iData.GetDataPresent(DataFormats.Text) = True Then
                         ' The clipboard matches if it equals the expanded argument or the expanded
                         ' lower-cased argument; otherwise the comparison is case-sensitive. A
                         ' clipboard with no text counts as no match.
@@ -95,7 +95,7 @@ Partial Public Class Ethaba
                 ElseIf ActionWord.Contains(FunNotClip) Or ActionWord.Contains(FunNotClip.ToLower) Then
                     Dim VarElement As String = Command.Replace(FunNotClip & "(", "").Replace(")", "").Replace(FunNotClip.ToLower & "(", "")
                     Dim iData As IDataObject = Clipboard.GetDataObject
-                    If iData.GetDataPresent(DataFormats.Text) = True Then
+                    If iData IsNot Nothing AndAlso iData.GetDataPresent(DataFormats.Text) = True Then
                         ' True only when neither form is equal. With no text on the clipboard,
                         ' both this test and FunClip give False, while FunNotClipCon gives True.
                         If Not LastProduce(VarElement) = iData.GetData(DataFormats.Text) And Not LastProduce(VarElement.ToLower) = iData.GetData(DataFormats.Text) Then
@@ -113,7 +113,7 @@ Partial Public Class Ethaba
                 ElseIf ActionWord.Contains(FunNotClipCon) Or ActionWord.Contains(FunNotClipCon.ToLower) Then
                     Dim VarElement As String = Command.Replace(FunNotClipCon & "(", "").Replace(")", "").Replace(FunNotClipCon.ToLower & "(", "")
                     Dim iData As IDataObject = Clipboard.GetDataObject
-                    If iData.GetDataPresent(DataFormats.Text) = True Then
+                    If iData IsNot Nothing AndAlso iData.GetDataPresent(DataFormats.Text) = True Then
                         Dim FullText As String = iData.GetData(DataFormats.Text)
                         ' Contains is case-sensitive and, unlike the equality tests, has no
                         ' lower-cased second try.
@@ -133,7 +133,7 @@ Partial Public Class Ethaba
                 ElseIf ActionWord.Contains(FunClipCon) Or ActionWord.Contains(FunClipCon.ToLower) Then
                     Dim VarElement As String = Command.Replace(FunClipCon & "(", "").Replace(")", "").Replace(FunClipCon.ToLower & "(", "")
                     Dim iData As IDataObject = Clipboard.GetDataObject
-                    If iData.GetDataPresent(DataFormats.Text) = True Then
+                    If iData IsNot Nothing AndAlso iData.GetDataPresent(DataFormats.Text) = True Then
                         Dim FullText As String = iData.GetData(DataFormats.Text)
                         If FullText.Contains(LastProduce(VarElement)) Then
                             IsAdv = True

@@ -5,9 +5,10 @@ Public Class StartTests
     <Fact>
     Public Sub MainFormLoadsWithItsHeaderLine()
         UI.Run(Sub()
-                   Dim editor As Global.Ethaba.Ethaba = Global.Ethaba.My.MyProject.Forms.Ethaba
+                   Dim editor As New Global.Ethaba.Ethaba()
                    editor.Show()
                    UI.Pump(Nothing, 200)
+                   editor.Hide()
                    Assert.Equal(editor.CodeHeader, editor.Code_rtf.Text)
                    Assert.StartsWith("\\Ethaba Version = '", editor.CodeHeader)
                    Assert.Equal(New Version(1, 4, 0, 0), GetType(Global.Ethaba.Ethaba).Assembly.GetName().Version)
