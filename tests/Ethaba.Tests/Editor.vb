@@ -8,6 +8,7 @@ Public Module Editor
         If Not form.Visible Then form.Show()
         If form.Running Then form.PlayStop_pic.PerformClick()
         form.ThisFile = ""
+        form.HighlightAlways = True
         form.Code_rtf.Text = If(script, form.CodeHeader)
         form.SRefreshHighlights()
         form.CodeWhenSaved = form.Code_rtf.Rtf

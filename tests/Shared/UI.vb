@@ -13,6 +13,7 @@ Imports Xunit
 Public Module UI
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private ReadOnly Worker As Thread = StartWorker()
+    Private ReadOnly Tickers As New List(Of System.Windows.Forms.Timer)
 
     Private Function StartWorker() As Thread
         Dim t As New Thread(Sub()
@@ -35,6 +36,10 @@ Public Module UI
                          Catch ex As Exception
                              failure = ex
                          Finally
+                             For Each ticker In Tickers
+                                 ticker.Dispose()
+                             Next
+                             Tickers.Clear()
                              done.Set()
                          End Try
                      End Sub)
@@ -54,11 +59,15 @@ Public Module UI
         Return until Is Nothing
     End Function
 
-    ''' <summary>Hands each modal window that opens from now on to the next handler, in turn.</summary>
+    ''' <summary>
+    ''' Hands each modal window that opens from now on, until the test body ends, to the next
+    ''' handler, in turn.
+    ''' </summary>
     Public Sub WhenModal(ByVal ParamArray handlers() As Action(Of Form))
         Dim waiting As New Queue(Of Action(Of Form))(handlers)
         Dim seen As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form))
         Dim ticker As New System.Windows.Forms.Timer With {.Interval = 30}
+        Tickers.Add(ticker)
         AddHandler ticker.Tick, Sub()
                                     For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                                         If waiting.Count > 0 AndAlso f.Visible AndAlso f.Modal AndAlso seen.Add(f) Then
