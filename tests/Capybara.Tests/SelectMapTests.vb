@@ -4,24 +4,75 @@ Imports Xunit
 Public Class SelectMapTests
 
     <Fact>
-    Public Sub ListsTheXmlMapsOfTheFolder()
+    Public Sub ListsTheXmlMapsOfTheFolderAndRefreshes()
         Dim folder As String = Maps.NewFolder()
-        File.WriteAllText(Path.Combine(folder, "Plains.xml"), "<mapinfo />")
-        File.WriteAllText(Path.Combine(folder, "Lakes.xml"), "<mapinfo />")
+        File.WriteAllBytes(Path.Combine(folder, "Plains.xml"), New Byte(3583) {})
+        File.WriteAllBytes(Path.Combine(folder, "Lakes.xml"), New Byte(2559) {})
         File.WriteAllText(Path.Combine(folder, "Lakes.xs"), "")
         UI.Run(Sub()
                    Dim picker As Global.Capybara.SelectMap = Global.Capybara.My.MyProject.Forms.SelectMap
                    picker.RMDir = folder
-                   Dim listed As New List(Of String)
+                   Dim rows As New List(Of String)
                    UI.WhenModal(Sub(dialog)
+                                    picker.Refresh_btn.PerformClick()
+                                    File.WriteAllText(Path.Combine(folder, "Hills.xml"), "")
+                                    picker.Refresh_btn.PerformClick()
                                     For Each item As ListViewItem In picker.Maps_lsv.Items
-                                        listed.Add(item.Text)
+                                        rows.Add(item.Text & " " & item.SubItems(1).Text & " " & item.SubItems(2).Text)
                                     Next
                                     UI.Click(dialog, "Cancel")
                                 End Sub)
                    Assert.Equal(DialogResult.Cancel, picker.ShowDialog())
-                   listed.Sort()
-                   Assert.Equal({"Lakes", "Plains"}, listed)
+                   rows.Sort()
+                   Dim changed = Function(name As String) File.GetLastWriteTime(Path.Combine(folder, name & ".xml")).ToString()
+                   Assert.Equal({"Hills 0 " & changed("Hills"), "Lakes 2 " & changed("Lakes"), "Plains 4 " & changed("Plains")}, rows)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OkWithNoMapSelectedKeepsTheWindowOpen()
+        UI.Run(Sub()
+                   Dim picker As Global.Capybara.SelectMap = Global.Capybara.My.MyProject.Forms.SelectMap
+                   picker.RMDir = Maps.Folder
+                   Dim caption As String = Nothing
+                   UI.WhenModal(Sub(dialog)
+                                    picker.Maps_lsv.SelectedItems.Clear()
+                                    UI.WhenModal(Sub(box)
+                                                     caption = box.Text
+                                                     UI.Click(box, "OK")
+                                                 End Sub)
+                                    UI.Click(dialog, "OK")
+                                    Assert.True(dialog.Visible)
+                                    UI.Click(dialog, "Cancel")
+                                End Sub)
+                   picker.ShowDialog()
+                   Assert.Equal("Map not selected", caption)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AMissingFolderBringsTheFolderPrompt()
+        Dim found As String = Maps.NewFolder()
+        File.WriteAllText(Path.Combine(found, "Found.xml"), "")
+        UI.Run(Sub()
+                   Dim picker As New Global.Capybara.SelectMap()
+                   picker.RMDir = Path.Combine(found, "missing")
+                   picker.RMFnder_ofd.SelectedPath = found
+                   Dim prompt As Form = Nothing
+                   UI.WhenModal(Sub(shown) Assert.Same(picker, shown),
+                                Sub(dialog)
+                                    prompt = dialog
+                                    UI.Click(dialog, "OK")
+                                End Sub,
+                                Sub(browser)
+                                    UI.Pump(Nothing, 500)
+                                    UI.Click(browser, "OK")
+                                    picker.BeginInvoke(Sub() UI.Click(picker, "Cancel"))
+                                End Sub)
+                   picker.ShowDialog()
+                   Assert.IsType(Of Global.Capybara.FolderPrompt_dlg)(prompt)
+                   Assert.Equal(found, picker.RMDir)
+                   Assert.Equal("Found", picker.Maps_lsv.Items(0).Text)
                End Sub)
     End Sub
 
