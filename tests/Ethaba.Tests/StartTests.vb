@@ -11,6 +11,8 @@ Public Class StartTests
                    editor.Hide()
                    Assert.Equal(editor.CodeHeader, editor.Code_rtf.Text)
                    Assert.StartsWith("\\Ethaba Version = '", editor.CodeHeader)
+                   editor.Code_rtf.Select(0, editor.CommentsMarker.Length)
+                   Assert.Equal(editor.CommentColour, editor.Code_rtf.SelectionColor)
                    Assert.Equal(New Version(1, 4, 0, 0), GetType(Global.Ethaba.Ethaba).Assembly.GetName().Version)
                End Sub)
     End Sub
