@@ -24,13 +24,10 @@ Public Class MainFormTests
         File.WriteAllText(Path.Combine(Maps.Folder, "Broken.xml"), "not a map")
         UI.Run(Sub()
                    Dim main = Maps.Opened("Valley")
-                   Dim caption As String = Nothing
-                   UI.WhenModal(Sub(box) UI.Click(box, "No"), Maps.Pick("Broken"), Sub(box)
-                                                                                         caption = box.Text
-                                                                                         UI.Click(box, "OK")
-                                                                                     End Sub)
+                   Dim captions As New List(Of String)
+                   UI.WhenModal(Sub(box) UI.Click(box, "No"), Maps.Pick("Broken"), UI.Answer("OK", captions))
                    main.OpenToolStripMenuItem.PerformClick()
-                   Assert.Equal("Error Occured", caption)
+                   Assert.Equal({"Error Occured"}, captions)
                    Assert.Equal("Valley", main.DisplayName_txt.Text)
                    Assert.Equal("Capybara 1.4 - [Valley]", main.Text)
                End Sub)
@@ -76,13 +73,10 @@ Public Class MainFormTests
                    Assert.False(IO.File.Exists(script))
                    Assert.Equal("", main.DisplayName_txt.Text & main.Summary_txt.Text & main.IconSource_txt.Text)
                    Assert.Equal("Capybara 1.4", main.Text)
-                   Dim caption As String = Nothing
-                   UI.WhenModal(Sub(box)
-                                    caption = box.Text
-                                    UI.Click(box, "OK")
-                                End Sub)
+                   Dim captions As New List(Of String)
+                   UI.WhenModal(UI.Answer("OK", captions))
                    main.Save_ots.PerformClick()
-                   Assert.Equal("Save cannot be performed", caption)
+                   Assert.Equal({"Save cannot be performed"}, captions)
                End Sub)
     End Sub
 

@@ -34,19 +34,16 @@ Public Class SelectMapTests
         UI.Run(Sub()
                    Dim picker As Global.Capybara.SelectMap = Global.Capybara.My.MyProject.Forms.SelectMap
                    picker.RMDir = Maps.Folder
-                   Dim caption As String = Nothing
+                   Dim captions As New List(Of String)
                    UI.WhenModal(Sub(dialog)
                                     picker.Maps_lsv.SelectedItems.Clear()
-                                    UI.WhenModal(Sub(box)
-                                                     caption = box.Text
-                                                     UI.Click(box, "OK")
-                                                 End Sub)
+                                    UI.WhenModal(UI.Answer("OK", captions))
                                     UI.Click(dialog, "OK")
                                     Assert.True(dialog.Visible)
                                     UI.Click(dialog, "Cancel")
                                 End Sub)
                    picker.ShowDialog()
-                   Assert.Equal("Map not selected", caption)
+                   Assert.Equal({"Map not selected"}, captions)
                End Sub)
     End Sub
 

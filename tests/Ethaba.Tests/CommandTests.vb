@@ -4,6 +4,11 @@ Imports Xunit
 
 Public Class CommandTests
 
+    ''' <summary>A path of its own under the temporary folder, not made yet.</summary>
+    Private Shared Function ScratchPath() As String
+        Return Path.Combine(Path.GetTempPath(), "ethaba-tests", Guid.NewGuid().ToString("N"))
+    End Function
+
     <Fact>
     Public Sub DoWaitSetsTheInterval()
         UI.Run(Sub()
@@ -103,7 +108,7 @@ Public Class CommandTests
 
     <Fact>
     Public Sub FolderAndFileCommandsReportATargetThatIsThereOrMissing()
-        Dim folder As String = Path.Combine(Path.GetTempPath(), "ethaba-tests", Guid.NewGuid().ToString("N"))
+        Dim folder As String = ScratchPath()
         Directory.CreateDirectory(Path.GetDirectoryName(folder))
         Dim file As String = folder & ".txt"
         IO.File.WriteAllText(file, "x")
@@ -138,7 +143,7 @@ Public Class CommandTests
 
     <Fact>
     Public Sub DoOpenStartsAnExecutableFile()
-        Dim folder As String = Path.Combine(Path.GetTempPath(), "ethaba-tests", Guid.NewGuid().ToString("N"))
+        Dim folder As String = ScratchPath()
         Directory.CreateDirectory(folder)
         Dim program As String = Path.Combine(folder, "mark.sh")
         IO.File.WriteAllText(program, "#!/bin/sh" & vbLf & "touch '" & folder & "/opened'" & vbLf)
@@ -151,7 +156,7 @@ Public Class CommandTests
 
     <Fact>
     Public Sub VariablesArePutIn()
-        Dim folder As String = Path.Combine(Path.GetTempPath(), "ethaba-tests", Guid.NewGuid().ToString("N"))
+        Dim folder As String = ScratchPath()
         UI.Run(Sub()
                    Dim form = Editor.Fresh()
                    Clipboard.SetText("clip")

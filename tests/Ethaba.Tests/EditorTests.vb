@@ -83,13 +83,10 @@ Public Class EditorTests
                    Dim form = Editor.Fresh()
                    form.ThisFile = file
                    form.Code_rtf.AppendText(vbLf & "DoWait(5)")
-                   Dim asked As String = Nothing
-                   UI.WhenModal(Sub(box)
-                                    asked = box.Text
-                                    UI.Click(box, "Yes")
-                                End Sub)
+                   Dim asked As New List(Of String)
+                   UI.WhenModal(UI.Answer("Yes", asked))
                    form.NewToolStripMenuItem.PerformClick()
-                   Assert.NotNull(asked)
+                   Assert.Single(asked)
                    Assert.Contains("DoWait(5)", IO.File.ReadAllText(file))
                    Assert.Equal(form.CodeHeader, form.Code_rtf.Text)
                End Sub)

@@ -6,13 +6,10 @@ Public Class RunTests
     Public Sub TextWithoutBracketsIsRefused()
         UI.Run(Sub()
                    Dim form = Editor.Fresh("just words")
-                   Dim caption As String = Nothing
-                   UI.WhenModal(Sub(box)
-                                    caption = box.Text
-                                    UI.Click(box, "OK")
-                                End Sub)
+                   Dim captions As New List(Of String)
+                   UI.WhenModal(UI.Answer("OK", captions))
                    form.PlayStop_pic.PerformClick()
-                   Assert.True(UI.Pump(Function() caption IsNot Nothing))
+                   Assert.True(UI.Pump(Function() captions.Count > 0))
                    Assert.False(form.Running)
                End Sub)
     End Sub

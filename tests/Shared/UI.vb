@@ -79,6 +79,14 @@ Public Module UI
         ticker.Start()
     End Sub
 
+    ''' <summary>A handler that notes the window's caption in captions and clicks the given button.</summary>
+    Public Function Answer(ByVal button As String, ByVal captions As List(Of String)) As Action(Of Form)
+        Return Sub(box)
+                   captions.Add(box.Text)
+                   Click(box, button)
+               End Sub
+    End Function
+
     ''' <summary>Clicks the button of a window whose text, without its access key, is given.</summary>
     Public Sub Click(ByVal window As Control, ByVal text As String)
         For Each c As Control In window.Controls
