@@ -3,7 +3,7 @@
 set -euo pipefail
 cd "$(dirname "$0")/.."
 missing=()
-for package in mono-devel libgdiplus xvfb xauth twm gcc libx11-dev libxtst-dev; do
+for package in mono-devel libgdiplus xvfb xauth twm xfonts-75dpi gcc libx11-dev libxtst-dev; do
   dpkg -s "$package" >/dev/null 2>&1 || missing+=("$package")
 done
 if [ ${#missing[@]} -gt 0 ]; then

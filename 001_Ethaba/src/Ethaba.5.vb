@@ -466,6 +466,8 @@ Partial Public Class Ethaba
             ' The font is read back from Options.TextFont, not from Fonts_fdg, which only seeds
             ' the dialog.
             Code_rtf.Font = Options.TextFont
+            NormFont = Options.TextFont
+            SubFont = New Font(Options.TextFont, Options.TextFont.Style Or FontStyle.Bold)
             HighlightAlways = Options.HighlightSyntax_chk.Checked
             SRefreshHighlights()
         End If

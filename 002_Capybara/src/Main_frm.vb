@@ -25,10 +25,11 @@ Public Class Main_frm
         Dim Descript As String
         Dim LoadDescr As String
         If CodeConvert = True Then
-            ' Line breaks become a literal \n so multi-line text fits in one attribute value. For
-            ' example, "A" CRLF "B" is saved as "A\nB". Sorting reverses this on open.
-            LoadDescr = Summary_txt.Text.Replace(Chr(13) & Chr(10), "\n")
-            Descript = Description_txt.Text.Replace(Chr(13) & Chr(10), "\n")
+            ' Line breaks (CRLF, or LF alone as a typed break may come) become a literal \n so
+            ' multi-line text fits in one attribute value. For example, "A" CRLF "B" is saved as
+            ' "A\nB". Sorting reverses this on open.
+            LoadDescr = Summary_txt.Text.Replace(Chr(13) & Chr(10), "\n").Replace(Chr(10), "\n")
+            Descript = Description_txt.Text.Replace(Chr(13) & Chr(10), "\n").Replace(Chr(10), "\n")
         Else
             LoadDescr = Summary_txt.Text
             Descript = Description_txt.Text

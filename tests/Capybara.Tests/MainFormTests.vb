@@ -39,22 +39,23 @@ Public Class MainFormTests
         UI.Run(Sub()
                    Dim main = Maps.Opened("Coast")
                    main.DisplayName_txt.Text = "Rocky Coast"
-                   main.Description_txt.Text = "First" & vbCrLf & "Second"
+                   main.Description_txt.Text = "First" & vbCrLf & "Second" & vbLf & "Third"
                    main.LoadImage_txt.Text = "ui\history\buildings\B_Dock"
                    main.Background_txt.Text = "ui\singleplayer\act1_splash"
                    main.IconSource_txt.Text = "ui\techs\spies\spies"
-                   main.Summary_txt.Text = "Short" & vbCrLf & "Summary"
+                   ' A break typed into a text box under Mono is LF alone; one set from the file is CR LF.
+                   main.Summary_txt.Text = "Short" & vbLf & "Summary"
                    UI.WhenModal(Sub(box) UI.Click(box, "Yes"))
                    main.SaveToolStripMenuItem.PerformClick()
                    Assert.Equal("<?xml version = ""1.0"" encoding = ""UTF-8""?>" & vbCrLf & "<mapinfo" & vbCrLf &
                                 "detailsText = ""Short\nSummary""" & vbCrLf & "imagepath = ""ui\techs\spies\spies""" & vbCrLf &
-                                "displayname = ""Rocky Coast""" & vbCrLf & "cannotReplace = """"" & vbCrLf & "loadDetailsText = ""First\nSecond""" & vbCrLf &
+                                "displayname = ""Rocky Coast""" & vbCrLf & "cannotReplace = """"" & vbCrLf & "loadDetailsText = ""First\nSecond\nThird""" & vbCrLf &
                                 "loadBackground = ""ui\singleplayer\act1_splash"">" & vbCrLf & "<loadss>ui\history\buildings\B_Dock</loadss>" & vbCrLf & "</mapinfo>",
                                 IO.File.ReadAllText(file))
                    main.ClearFields()
                    Maps.Opened("Coast")
                    Assert.Equal("Rocky Coast", main.DisplayName_txt.Text)
-                   Assert.Equal("First" & vbCrLf & "Second", main.Description_txt.Text)
+                   Assert.Equal("First" & vbCrLf & "Second" & vbCrLf & "Third", main.Description_txt.Text)
                    Assert.Equal("Short" & vbCrLf & "Summary", main.Summary_txt.Text)
                    Assert.Equal("ui\history\buildings\B_Dock", main.LoadImage_txt.Text)
                End Sub)

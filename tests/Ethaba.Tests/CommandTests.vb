@@ -126,7 +126,7 @@ Public Class CommandTests
     End Sub
 
     <Fact>
-    Public Sub PlayWavPlaysAWaveFile()
+    Public Sub PlayWavPlaysAWaveFileAndLogsAMissingOne()
         Dim wav As String = Path.GetTempFileName()
         Using w As New BinaryWriter(IO.File.Create(wav))
             Dim samples As Integer = 800
@@ -138,6 +138,12 @@ Public Class CommandTests
                    Dim form = Editor.Fresh()
                    Dim log = Editor.Run(form, "PlayWAV(" & wav & ")", Function() form.Debug_txt.Text.Contains("Playing"))
                    Assert.DoesNotContain("error", log)
+                   ' A missing file is an error of that line only: the program and its script stay.
+                   Dim script As String = "PlayWAV(" & wav & ".missing)" & vbLf & "DoWait(1000)"
+                   log = Editor.Run(form, script, Function() form.Debug_txt.Text.Contains("Waiting"))
+                   Assert.Equal("An error occured...", Editor.Lines(log)(1))
+                   UI.Pump(Nothing, 500)
+                   Assert.Equal(script, form.Code_rtf.Text.TrimEnd(vbLf))
                End Sub)
     End Sub
 

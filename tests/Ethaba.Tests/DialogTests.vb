@@ -6,7 +6,7 @@ Public Class DialogTests
     Private Shared ReadOnly Picked As New Font("DejaVu Serif", 12, FontStyle.Italic)
 
     ''' <summary>Opens Tools > Options, changes every setting in it and leaves with the given button.</summary>
-    Private Shared Sub ChangeOptions(ByVal form As Global.Ethaba.Ethaba, ByVal button As String)
+    Private Shared Sub ChangeOptions(ByVal form As Global.Ethaba.Ethaba, ByVal button As String, Optional ByVal highlight As Boolean = False)
         Dim options As Global.Ethaba.Options = Global.Ethaba.My.MyProject.Forms.Options
         UI.WhenModal(Sub(dialog)
                          options.Objects_lbx.SelectedItem = "Keys"
@@ -18,33 +18,49 @@ Public Class DialogTests
                          options.Choose_btn.PerformClick()
                          options.Options_tbc.SelectedTab = options.Settings_tpg
                          options.ChooseFont_btn.PerformClick()
-                         options.HighlightSyntax_chk.Checked = False
+                         options.HighlightSyntax_chk.Checked = highlight
                          UI.Click(dialog, button)
                      End Sub)
         form.OptionsToolStripMenuItem.PerformClick()
     End Sub
 
+    ''' <summary>The font that the editor shows on the first occurrence of the word.</summary>
+    Private Shared Function FontOf(ByVal form As Global.Ethaba.Ethaba, ByVal word As String) As String
+        form.Code_rtf.Select(form.Code_rtf.Text.IndexOf(word), word.Length)
+        Dim shown As Font = form.Code_rtf.SelectionFont
+        Return shown.Name & " " & shown.Size & " " & shown.Style.ToString()
+    End Function
+
     <Fact>
     Public Sub OptionsReachTheEditorOnOkOnly()
         UI.Run(Sub()
-                   Dim form = Editor.Fresh("DoKeys(kEnter)")
+                   Dim form = Editor.Fresh("DoKeys(kEnter)" & vbLf & "<STOP>")
                    form.ReadingRate = 1000
                    Dim font As Font = form.Code_rtf.Font
+                   Dim normal As Font = form.NormFont, bold As Font = form.SubFont
                    ChangeOptions(form, "Cancel")
                    Assert.Equal(Color.Olive, form.KeyColour)
                    Assert.Equal(1000, form.ReadingRate)
                    Assert.True(form.HighlightAlways)
                    Assert.Equal(font, form.Code_rtf.Font)
-                   ChangeOptions(form, "OK")
+                   form.SRefreshHighlights()
+                   Assert.Equal(normal.Name & " 8 Regular", FontOf(form, "DoKeys"))
+                   ' With highlighting on, the highlighted text takes the chosen font, and <STOP> its bold form.
+                   ChangeOptions(form, "OK", True)
                    Assert.Equal(Color.Red, form.KeyColour)
                    Assert.Equal(250, form.ReadingRate)
-                   Assert.False(form.HighlightAlways)
                    Assert.Equal(Picked.FontFamily, form.Code_rtf.Font.FontFamily)
+                   Assert.Equal(Picked.Name & " 12 Italic", FontOf(form, "DoKeys"))
+                   Assert.Equal(Picked.Name & " 12 Bold, Italic", FontOf(form, "<STOP>"))
+                   ChangeOptions(form, "OK")
+                   Assert.False(form.HighlightAlways)
                    form.Code_rtf.SelectAll()
                    Assert.Equal(Color.Black, form.Code_rtf.SelectionColor)
                    form.HighlightAlways = True
                    form.KeyColour = Color.Olive
                    form.Code_rtf.Font = font
+                   form.NormFont = normal
+                   form.SubFont = bold
                End Sub)
     End Sub
 
