@@ -11,7 +11,7 @@ if [ ${#missing[@]} -gt 0 ]; then
   $sudo apt-get update -q
   DEBIAN_FRONTEND=noninteractive $sudo apt-get install -y -q "${missing[@]}"
 fi
-export DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
+source scripts/env.sh
 gcc -shared -fPIC -O2 -o stubs/user32/libuser32.so stubs/user32/user32.c -lX11 -lXtst
 for project in stubs/HelpServer 001_Ethaba/src 002_Capybara/src tests/Ethaba.Tests tests/Capybara.Tests; do
   dotnet build "$project" -nologo -v quiet -clp:ErrorsOnly

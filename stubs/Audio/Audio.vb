@@ -22,7 +22,6 @@ Namespace My
 
         Public Shadows Sub Play(ByVal location As String, ByVal playMode As AudioPlayMode)
             Dim Player As New System.Media.SoundPlayer(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(location)))
-            Player.Load()
             Select Case playMode
                 Case AudioPlayMode.WaitToComplete
                     Player.PlaySync()
