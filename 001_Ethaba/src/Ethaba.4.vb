@@ -196,7 +196,7 @@ Partial Public Class Ethaba
     'Highightborder
     '----------------------------------------------------------------------------------------------------------------------
     Private Sub Code_rtf_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Code_rtf.KeyDown
-        If e.KeyValue = 65536 Then
+        If e.KeyCode = Keys.ShiftKey Then
             RefreshHighlights()
         End If
 
@@ -315,12 +315,17 @@ Partial Public Class Ethaba
         ProStop()
         If OpenCode_ofd.ShowDialog = Windows.Forms.DialogResult.OK Then
             If Not OpenCode_ofd.FileName = "" Then
-                ThisFile = OpenCode_ofd.FileName
-                Dim fs As New IO.StreamReader(ThisFile)
+                Dim fs As New IO.StreamReader(OpenCode_ofd.FileName)
                 ' Setting Rtf throws ArgumentException if the file is not valid RTF. Files are
-                ' saved by Write as RTF, not plain text.
-                Code_rtf.Rtf = fs.ReadToEnd
-                fs.Close()
+                ' saved by Write as RTF, not plain text. The file is closed either way, and
+                ' ThisFile changes only once the file has loaded, so a later save cannot write
+                ' over the file that failed.
+                Try
+                    Code_rtf.Rtf = fs.ReadToEnd
+                Finally
+                    fs.Close()
+                End Try
+                ThisFile = OpenCode_ofd.FileName
                 Me.Text = AppName & " - [" & ThisFile & "]"
                 CodeWhenSaved = Code_rtf.Rtf
                 SRefreshHighlights()

@@ -27,7 +27,7 @@ Partial Public Class Ethaba
     'it has to (i.e. typing in a message), or it will store information stored in
     'a variable and output it (i.e. getting the date and time, expecting the
     'value back).
-    Sub ActOnGivenText(ByVal Command As String)
+    Sub ActOnGivenText(ByVal Command As String, Optional ByVal Skipped As Integer = 0)
 
         ' Every branch tests ActionWord with Contains, so the first branch whose name appears
         ' wins. If one command name contains another, the longer one must be tested earlier. Each
@@ -44,14 +44,16 @@ Partial Public Class Ethaba
                 If ActionWord.Contains(CommentsMarker) Then
                     ' Comment lines are skipped at once instead of waiting for a timer tick. C
                     ' moves to the next line and wraps to 0 after the last; e.g. with LineCount =
-                    ' 5 and C = 4 the next line is 0. That line runs in this same call.
+                    ' 5 and C = 4 the next line is 0. That line runs in this same call, unless
+                    ' Skipped shows that every line has been passed over already: then nothing in
+                    ' the script runs, and the tick ends.
                     If Not C = LineCount - 1 Then
                         C = C + 1
                     Else
                         C = 0
                     End If
                     TheText = Code_rtf.Lines(C)
-                    ActOnGivenText(TheText)
+                    If Skipped < LineCount - 1 Then ActOnGivenText(TheText, Skipped + 1)
                     '''''''''''''''''''''''''
                 ElseIf ActionWord.Contains(FunWait) Or ActionWord.Contains(FunWait.ToLower) Then
                     ' The argument is the line with "Name(" and every ")" removed, then converted
@@ -299,7 +301,7 @@ Partial Public Class Ethaba
                         C = 0
                     End If
                     TheText = Code_rtf.Lines(C)
-                    ActOnGivenText(TheText)
+                    If Skipped < LineCount - 1 Then ActOnGivenText(TheText, Skipped + 1)
                 End If
             End If
         Catch ex As Exception

@@ -199,11 +199,11 @@ Partial Public Class Ethaba
     ''' </summary>
     Public Declare Auto Function GetCursorPos Lib "User32.dll" (ByRef lpPoint As Point) As Long
     ''' <summary>
-    ''' Each parameter is declared Long, which is 64 bits in VB.NET. The first argument takes the
-    ''' MOUSEEVENTF values above, and the Or of a down and an up flag makes a single call that
-    ''' presses and releases.
+    ''' The first four parameters are 32-bit Integers and the last is pointer-sized, as the native
+    ''' function takes them. The first argument takes the MOUSEEVENTF values above, and the Or of a
+    ''' down and an up flag makes a single call that presses and releases.
     ''' </summary>
-    Public Declare Sub mouse_event Lib "user32" (ByVal dwFlags As Long, ByVal dx As Long, ByVal dy As Long, ByVal cButtons As Long, ByVal dwExtraInfo As Long)
+    Public Declare Sub mouse_event Lib "user32" (ByVal dwFlags As Integer, ByVal dx As Integer, ByVal dy As Integer, ByVal cButtons As Integer, ByVal dwExtraInfo As IntPtr)
 
     ''' <summary>
     ''' InitializeComponent creates every control field declared above. Until it has run they are

@@ -39,8 +39,9 @@ Public Class Main_frm
         ' Attributes are written in a fixed order (detailsText, imagepath, displayname,
         ' cannotReplace, loadDetailsText, loadBackground), and OpenFile checks names by position
         ' 0, 1, 2, 4 and 5. Reordering them here changes which casing OpenFile reads. Summary_txt
-        ' goes to detailsText and Description_txt goes to loadDetailsText.
-        Write.Write(XMLHead & Chr(13) & Chr(10) & "<mapinfo" & Chr(13) & Chr(10) & "detailsText = " & Par & LoadDescr & Par & Chr(13) & Chr(10) & "imagepath = " & Par & IconSource_txt.Text & Par & Chr(13) & Chr(10) & "displayname = " & Par & DisplayName_txt.Text & Par & Chr(13) & Chr(10) & "cannotReplace = " & Par & Par & Chr(13) & Chr(10) & "loadDetailsText = " & Par & Descript & Par & Chr(13) & Chr(10) & "loadBackground = " & Par & Background_txt.Text & Par & ">" & Chr(13) & Chr(10) & "<loadss>" & LoadImage_txt.Text & "</loadss>" & Chr(13) & Chr(10) & "</mapinfo>")
+        ' goes to detailsText and Description_txt goes to loadDetailsText. Each value is escaped
+        ' (& < > " ') so that the file stays well-formed XML.
+        Write.Write(XMLHead & Chr(13) & Chr(10) & "<mapinfo" & Chr(13) & Chr(10) & "detailsText = " & Par & System.Security.SecurityElement.Escape(LoadDescr) & Par & Chr(13) & Chr(10) & "imagepath = " & Par & System.Security.SecurityElement.Escape(IconSource_txt.Text) & Par & Chr(13) & Chr(10) & "displayname = " & Par & System.Security.SecurityElement.Escape(DisplayName_txt.Text) & Par & Chr(13) & Chr(10) & "cannotReplace = " & Par & Par & Chr(13) & Chr(10) & "loadDetailsText = " & Par & System.Security.SecurityElement.Escape(Descript) & Par & Chr(13) & Chr(10) & "loadBackground = " & Par & System.Security.SecurityElement.Escape(Background_txt.Text) & Par & ">" & Chr(13) & Chr(10) & "<loadss>" & System.Security.SecurityElement.Escape(LoadImage_txt.Text) & "</loadss>" & Chr(13) & Chr(10) & "</mapinfo>")
         Write.Close()
     End Sub
     Public Sub OpenFile()
@@ -49,7 +50,10 @@ Public Class Main_frm
             ' This needs a selected item in SelectMap. With none, SelectedItems(0) throws and the
             ' Catch reports it.
             Doc.Load(SelectMap.RMDir & "\" & SelectMap.Maps_lsv.SelectedItems(0).Text & ".xml")
-            CurFileURL = SelectMap.RMDir & "\" & SelectMap.Maps_lsv.SelectedItems(0).Text & ".xml"
+            ' From here the fields take the new map's values, so no map is open until all of it has
+            ' been read: a map that fails part way is saved over by neither the old nor the new path.
+            CurFileURL = ""
+            Me.Text = ProgName
             Dim Reader As New StreamReader(SelectMap.RMDir & "\" & SelectMap.Maps_lsv.SelectedItems(0).Text & ".xml")
             Dim lines As String = Reader.ReadToEnd
             Reader.Close()
@@ -102,6 +106,7 @@ Public Class Main_frm
             End If
             ' This runs only when CodeConvert is set, mirroring the conversion done in SaveFile.
             If CodeConvert = True Then Sorting()
+            CurFileURL = SelectMap.RMDir & "\" & SelectMap.Maps_lsv.SelectedItems(0).Text & ".xml"
             CurShort = SelectMap.Maps_lsv.SelectedItems(0).Text
             Me.Text = ProgName & " - " & "[" & CurShort & "]"
         Catch ex As Exception
@@ -190,7 +195,7 @@ Public Class Main_frm
         Try
             ' Every ".xml" in the path is replaced, so the .xs path is derived from the whole
             ' string. FileInfo.Delete does not throw for a missing file, so the fields are cleared
-            ' even without an .xs file. Any other failure is swallowed and leaves the map open.
+            ' even without an .xs file. Any other failure is reported and leaves the map open.
             Dim del_rms As New FileInfo(CurFileURL.Replace(".xml", ".xs"))
             Dim del_xml As New FileInfo(CurFileURL)
             del_rms.Delete()
@@ -201,7 +206,7 @@ Public Class Main_frm
             ClearFields()
             MsgBox("Map successfully trashed!", MsgBoxStyle.Information Or MsgBoxStyle.OkOnly, "Success")
         Catch ex As Exception
-
+            MsgBox("The map could not be deleted: " & ex.Message, MsgBoxStyle.Critical, "Error Occured")
         End Try
     End Sub
 

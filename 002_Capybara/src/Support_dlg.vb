@@ -26,11 +26,16 @@ Public Class Support_dlg
     End Sub
 
     Public Sub LoadField(ByVal URL As String)
-        Dim support_cli As New System.Net.WebClient
+        Using support_cli As New System.Net.WebClient
 
-        ' The literal two-character "\n" becomes CR LF so the multiline box shows line breaks; the
-        ' download blocks until done.
-        SupportDoc_txt.Text = support_cli.DownloadString(URL).Replace("\n", Chr(13) & Chr(10))
+            ' The literal two-character "\n" becomes CR LF so the multiline box shows line breaks; the
+            ' download blocks until done. When it fails, the box says so in place of the text.
+            Try
+                SupportDoc_txt.Text = support_cli.DownloadString(URL).Replace("\n", Chr(13) & Chr(10))
+            Catch ex As System.Net.WebException
+                SupportDoc_txt.Text = "This section could not be loaded: " & ex.Message
+            End Try
+        End Using
     End Sub
 
     Private Sub Support_dlg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

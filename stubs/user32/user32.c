@@ -41,9 +41,9 @@ int64_t GetCursorPos(POINT *point)
 
 /* MOUSEEVENTF flags: 2/4 left down/up, 8/16 right down/up, 32/64 middle down/up.
  * X numbers the buttons 1 left, 2 middle, 3 right. */
-void mouse_event(int64_t flags, int64_t dx, int64_t dy, int64_t data, int64_t extra)
+void mouse_event(uint32_t flags, uint32_t dx, uint32_t dy, uint32_t data, uintptr_t extra)
 {
-    static const struct { int64_t flag; unsigned int button; Bool press; } events[] = {
+    static const struct { uint32_t flag; unsigned int button; Bool press; } events[] = {
         {2, 1, True}, {4, 1, False}, {8, 3, True}, {16, 3, False}, {32, 2, True}, {64, 2, False}};
     Display *dpy = display();
     unsigned int i;

@@ -30,6 +30,19 @@ Public Class MainFormTests
                    Assert.Equal({"Error Occured"}, captions)
                    Assert.Equal("Valley", main.DisplayName_txt.Text)
                    Assert.Equal("Capybara 1.4 - [Valley]", main.Text)
+                   ' A map that fails part way through leaves no map open, so Save writes over neither.
+                   Dim unfinished As String = Path.Combine(Maps.Folder, "Partial.xml")
+                   File.WriteAllText(unfinished, "<mapinfo detailsText = ""s"" imagepath = ""i"" displayname = ""Partial"" loadDetailsText = ""d""/>")
+                   UI.WhenModal(Sub(box) UI.Click(box, "No"), Maps.Pick("Partial"), UI.Answer("OK", captions),
+                                Sub(box)
+                                    captions.Add(box.Text)
+                                    UI.Click(box, If(box.Text = "Save Changes?", "Yes", "OK"))
+                                End Sub)
+                   main.OpenToolStripMenuItem.PerformClick()
+                   main.SaveToolStripMenuItem.PerformClick()
+                   Assert.Equal({"Error Occured", "Error Occured", "Save cannot be performed"}, captions)
+                   Assert.Equal("<mapinfo detailsText = ""s"" imagepath = ""i"" displayname = ""Partial"" loadDetailsText = ""d""/>", File.ReadAllText(unfinished))
+                   Assert.Contains("displayname = ""Valley""", File.ReadAllText(Path.Combine(Maps.Folder, "Valley.xml")))
                End Sub)
     End Sub
 
@@ -38,7 +51,7 @@ Public Class MainFormTests
         Dim file As String = Maps.Write("Coast", "s", "i", "Coast", "d", "b", "l")
         UI.Run(Sub()
                    Dim main = Maps.Opened("Coast")
-                   main.DisplayName_txt.Text = "Rocky Coast"
+                   main.DisplayName_txt.Text = "Rocky & ""Stony"" <Coast>"
                    main.Description_txt.Text = "First" & vbCrLf & "Second" & vbLf & "Third"
                    main.LoadImage_txt.Text = "ui\history\buildings\B_Dock"
                    main.Background_txt.Text = "ui\singleplayer\act1_splash"
@@ -49,12 +62,12 @@ Public Class MainFormTests
                    main.SaveToolStripMenuItem.PerformClick()
                    Assert.Equal("<?xml version = ""1.0"" encoding = ""UTF-8""?>" & vbCrLf & "<mapinfo" & vbCrLf &
                                 "detailsText = ""Short\nSummary""" & vbCrLf & "imagepath = ""ui\techs\spies\spies""" & vbCrLf &
-                                "displayname = ""Rocky Coast""" & vbCrLf & "cannotReplace = """"" & vbCrLf & "loadDetailsText = ""First\nSecond\nThird""" & vbCrLf &
+                                "displayname = ""Rocky &amp; &quot;Stony&quot; &lt;Coast&gt;""" & vbCrLf & "cannotReplace = """"" & vbCrLf & "loadDetailsText = ""First\nSecond\nThird""" & vbCrLf &
                                 "loadBackground = ""ui\singleplayer\act1_splash"">" & vbCrLf & "<loadss>ui\history\buildings\B_Dock</loadss>" & vbCrLf & "</mapinfo>",
                                 IO.File.ReadAllText(file))
                    main.ClearFields()
                    Maps.Opened("Coast")
-                   Assert.Equal("Rocky Coast", main.DisplayName_txt.Text)
+                   Assert.Equal("Rocky & ""Stony"" <Coast>", main.DisplayName_txt.Text)
                    Assert.Equal("First" & vbCrLf & "Second" & vbCrLf & "Third", main.Description_txt.Text)
                    Assert.Equal("Short" & vbCrLf & "Summary", main.Summary_txt.Text)
                    Assert.Equal("ui\history\buildings\B_Dock", main.LoadImage_txt.Text)
@@ -87,13 +100,17 @@ Public Class MainFormTests
         UI.Run(Sub()
                    Dim main = Maps.Opened("Forest")
                    Dim icons As Global.Capybara.Icons = Global.Capybara.My.MyProject.Forms.Icons
+                   Dim armorImage As String = Nothing
                    UI.WhenModal(Sub(dialog)
+                                    Dim armor As ListViewItem = icons.Icons_lsv.Items.Cast(Of ListViewItem).Single(Function(item) item.Text = "Armor Plating")
+                                    armorImage = icons.Icons_ils.Images.Keys(armor.ImageIndex)
                                     icons.Icons_lsv.Items.Cast(Of ListViewItem).Single(Function(item) item.Text = "Steam Power").Selected = True
                                     icons.Icons_lsv.SelectedItems.Clear()
                                     UI.Click(dialog, "OK")
                                 End Sub)
                    main.ChooseIcon_btn.PerformClick()
                    Assert.Equal("ui\techs\steam_power\steam_power", main.IconSource_txt.Text)
+                   Assert.Equal("armor_plating.JPG", armorImage)
                End Sub)
     End Sub
 
@@ -154,6 +171,19 @@ Public Class MainFormTests
                    Assert.Equal({"Welcome: Welcome to Capybara!",
                                  "Field Explanation: Display Name: the name of the map in the game's map list.",
                                  "Popular Maps: Capybara lists every .xml file in the random map folder, with its size in kB and the date it was last changed."}, texts)
+                   ' With the help host out of reach, the dialog still opens and says so.
+                   Dim proxy As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
+                   Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:9")
+                   Try
+                       UI.WhenModal(Sub(dialog)
+                                        texts.Add(support.SupportDoc_txt.Text)
+                                        dialog.Close()
+                                    End Sub)
+                       main.SupportDocsToolStripMenuItem.PerformClick()
+                   Finally
+                       Net.WebRequest.DefaultWebProxy = proxy
+                   End Try
+                   Assert.StartsWith("This section could not be loaded: ", texts.Last())
                End Sub)
     End Sub
 

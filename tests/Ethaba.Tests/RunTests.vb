@@ -29,6 +29,13 @@ Public Class RunTests
                    Dim form = Editor.Fresh()
                    Dim log = Editor.Run(form, "\\ a comment" & vbLf & "nothing here" & vbLf & "DoWait(13)", Function() form.Debug_txt.Text.Split({"Waiting"}, StringSplitOptions.None).Length > 2)
                    Assert.All(Editor.Lines(log).Skip(1), Sub(line) Assert.Equal("Waiting for 13 milliseconds...", line))
+                   ' With nothing to run, each tick passes over every line once and the script waits to be stopped.
+                   Dim ticks As Integer = 0
+                   Dim count As EventHandler = Sub() ticks += 1
+                   AddHandler form.Compile_tmr.Tick, count
+                   log = Editor.Run(form, "\\ a note (no command)" & vbLf & "nothing(here)", Function() ticks > 5)
+                   RemoveHandler form.Compile_tmr.Tick, count
+                   Assert.Equal({"Starting script..."}, Editor.Lines(log))
                End Sub)
     End Sub
 
