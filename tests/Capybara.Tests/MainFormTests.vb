@@ -32,7 +32,8 @@ Public Class MainFormTests
                    Assert.Equal("Capybara 1.4 - [Valley]", main.Text)
                    ' A map that fails part way through leaves no map open, so Save writes over neither.
                    Dim unfinished As String = Path.Combine(Maps.Folder, "Partial.xml")
-                   File.WriteAllText(unfinished, "<mapinfo detailsText = ""s"" imagepath = ""i"" displayname = ""Partial"" loadDetailsText = ""d""/>")
+                   Dim unfinishedMap As String = "<mapinfo detailsText = ""s"" imagepath = ""i"" displayname = ""Partial"" loadDetailsText = ""d""/>"
+                   File.WriteAllText(unfinished, unfinishedMap)
                    UI.WhenModal(Sub(box) UI.Click(box, "No"), Maps.Pick("Partial"), UI.Answer("OK", captions),
                                 Sub(box)
                                     captions.Add(box.Text)
@@ -41,7 +42,7 @@ Public Class MainFormTests
                    main.OpenToolStripMenuItem.PerformClick()
                    main.SaveToolStripMenuItem.PerformClick()
                    Assert.Equal({"Error Occured", "Error Occured", "Save cannot be performed"}, captions)
-                   Assert.Equal("<mapinfo detailsText = ""s"" imagepath = ""i"" displayname = ""Partial"" loadDetailsText = ""d""/>", File.ReadAllText(unfinished))
+                   Assert.Equal(unfinishedMap, File.ReadAllText(unfinished))
                    Assert.Contains("displayname = ""Valley""", File.ReadAllText(Path.Combine(Maps.Folder, "Valley.xml")))
                End Sub)
     End Sub

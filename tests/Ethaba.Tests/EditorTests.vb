@@ -75,14 +75,15 @@ Public Class EditorTests
                    Assert.Equal(form.AppName & " - [" & file & "]", form.Text)
                    ' A file that is not a script fails to open, and Save still writes to the script.
                    Dim other As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".escr")
-                   IO.File.WriteAllText(other, "{\rtf1 \'zz}")
+                   Dim damaged As String = "{\rtf1 \'zz}"
+                   IO.File.WriteAllText(other, damaged)
                    form.CodeWhenSaved = form.Code_rtf.Rtf
                    form.OpenCode_ofd.FileName = other
                    UI.WhenModal(Sub(dialog) UI.Click(dialog, "Open"))
                    Assert.ThrowsAny(Of Exception)(Sub() form.OpenToolStripMenuItem.PerformClick())
                    Assert.Equal(file, form.ThisFile)
                    form.SaveToolStripMenuItem.PerformClick()
-                   Assert.Equal("{\rtf1 \'zz}", IO.File.ReadAllText(other))
+                   Assert.Equal(damaged, IO.File.ReadAllText(other))
                End Sub)
     End Sub
 
