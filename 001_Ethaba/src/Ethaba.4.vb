@@ -200,8 +200,8 @@ Partial Public Class Ethaba
             RefreshHighlights()
         End If
 
-        ' 13 is the Enter key code, so highlights are refreshed at the end of each line.
-        If e.KeyValue = 13 Then
+        ' Highlights are refreshed at the end of each line.
+        If e.KeyCode = Keys.Enter Then
             RefreshHighlights()
         End If
     End Sub
@@ -487,15 +487,13 @@ Partial Public Class Ethaba
         SetCursorPos(X, Y)
         Select Case Button
             Case "Left"
-                ' Win32 mouse_event flags: 2 is left down and 4 is left up. Sending them in that
-                ' order makes one full click at the cursor.
-                mouse_event(2, 0, 0, 0, 0)
-                mouse_event(4, 0, 0, 0, 0)
+                ' A left down and then a left up make one full click at the cursor.
+                mouse_event(MOUSEEVENTF_LEFTDOWN, 0, 0, 0, 0)
+                mouse_event(MOUSEEVENTF_LEFTUP, 0, 0, 0, 0)
 
             Case "Right"
-                ' 8 is right down and 16 is right up.
-                mouse_event(8, 0, 0, 0, 0)
-                mouse_event(16, 0, 0, 0, 0)
+                mouse_event(MOUSEEVENTF_RIGHTDOWN, 0, 0, 0, 0)
+                mouse_event(MOUSEEVENTF_RIGHTUP, 0, 0, 0, 0)
         End Select
     End Sub
 

@@ -242,12 +242,11 @@ Partial Public Class Ethaba
                     Dim XYCoordinates() As String = Coordinates.Split(",")
 
                     SetCursorPos(LastProduce(XYCoordinates(0).ToString), LastProduce(XYCoordinates(1).ToString))
-                    ' &H2 is the left-button-down flag and &H4 below is left-button-up. The button
-                    ' is pressed at the start point and released at the end point, with no pause
-                    ' between.
-                    mouse_event(&H2, 0, 0, 0, 0)
+                    ' The button is pressed at the start point and released at the end point, with
+                    ' no pause between.
+                    mouse_event(MOUSEEVENTF_LEFTDOWN, 0, 0, 0, 0)
                     SetCursorPos(LastProduce(XYCoordinates(2).ToString), LastProduce(XYCoordinates(3).ToString))
-                    mouse_event(&H4, 0, 0, 0, 0)
+                    mouse_event(MOUSEEVENTF_LEFTUP, 0, 0, 0, 0)
                     WriteDebug("Dragging from " & XYCoordinates(0).ToString & ", " & XYCoordinates(1).ToString & " to " & XYCoordinates(2).ToString & ", " & XYCoordinates(3).ToString)
                     '''''''''''''''''''''''''
                 ElseIf ActionWord.Contains(FunKeys) Or ActionWord.Contains(FunKeys.ToLower) Then

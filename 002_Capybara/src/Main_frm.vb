@@ -8,7 +8,7 @@ Public Class Main_frm
     Public MyVer As Integer = 1000
     Public CodeConvert As Boolean = True
     Public HideSelection As Boolean = False
-    Public Par As String = Chr(34)
+    Public Par As String = ControlChars.Quote
     Public XMLHead As String = "<?xml version = " & Par & "1.0" & Par & " encoding = " & Par & "UTF-8" & Par & "?>"
 
     Public Sub SaveSequence()
@@ -28,8 +28,8 @@ Public Class Main_frm
             ' Line breaks (CRLF, or LF alone as a typed break may come) become a literal \n so
             ' multi-line text fits in one attribute value. For example, "A" CRLF "B" is saved as
             ' "A\nB". Sorting reverses this on open.
-            LoadDescr = Summary_txt.Text.Replace(Chr(13) & Chr(10), "\n").Replace(Chr(10), "\n")
-            Descript = Description_txt.Text.Replace(Chr(13) & Chr(10), "\n").Replace(Chr(10), "\n")
+            LoadDescr = Summary_txt.Text.Replace(vbCrLf, "\n").Replace(vbLf, "\n")
+            Descript = Description_txt.Text.Replace(vbCrLf, "\n").Replace(vbLf, "\n")
         Else
             LoadDescr = Summary_txt.Text
             Descript = Description_txt.Text
@@ -41,7 +41,7 @@ Public Class Main_frm
         ' 0, 1, 2, 4 and 5. Reordering them here changes which casing OpenFile reads. Summary_txt
         ' goes to detailsText and Description_txt goes to loadDetailsText. Each value is escaped
         ' (& < > " ') so that the file stays well-formed XML.
-        Write.Write(XMLHead & Chr(13) & Chr(10) & "<mapinfo" & Chr(13) & Chr(10) & "detailsText = " & Par & System.Security.SecurityElement.Escape(LoadDescr) & Par & Chr(13) & Chr(10) & "imagepath = " & Par & System.Security.SecurityElement.Escape(IconSource_txt.Text) & Par & Chr(13) & Chr(10) & "displayname = " & Par & System.Security.SecurityElement.Escape(DisplayName_txt.Text) & Par & Chr(13) & Chr(10) & "cannotReplace = " & Par & Par & Chr(13) & Chr(10) & "loadDetailsText = " & Par & System.Security.SecurityElement.Escape(Descript) & Par & Chr(13) & Chr(10) & "loadBackground = " & Par & System.Security.SecurityElement.Escape(Background_txt.Text) & Par & ">" & Chr(13) & Chr(10) & "<loadss>" & System.Security.SecurityElement.Escape(LoadImage_txt.Text) & "</loadss>" & Chr(13) & Chr(10) & "</mapinfo>")
+        Write.Write(XMLHead & vbCrLf & "<mapinfo" & vbCrLf & "detailsText = " & Par & System.Security.SecurityElement.Escape(LoadDescr) & Par & vbCrLf & "imagepath = " & Par & System.Security.SecurityElement.Escape(IconSource_txt.Text) & Par & vbCrLf & "displayname = " & Par & System.Security.SecurityElement.Escape(DisplayName_txt.Text) & Par & vbCrLf & "cannotReplace = " & Par & Par & vbCrLf & "loadDetailsText = " & Par & System.Security.SecurityElement.Escape(Descript) & Par & vbCrLf & "loadBackground = " & Par & System.Security.SecurityElement.Escape(Background_txt.Text) & Par & ">" & vbCrLf & "<loadss>" & System.Security.SecurityElement.Escape(LoadImage_txt.Text) & "</loadss>" & vbCrLf & "</mapinfo>")
         Write.Close()
     End Sub
     Public Sub OpenFile()
@@ -125,9 +125,9 @@ Public Class Main_frm
         End If
     End Sub
     Public Sub Sorting()
-        Dim result As String = Description_txt.Text.Replace("\n", Chr(13) & Chr(10))
+        Dim result As String = Description_txt.Text.Replace("\n", vbCrLf)
         Description_txt.Text = result
-        Dim results As String = Summary_txt.Text.Replace("\n", Chr(13) & Chr(10))
+        Dim results As String = Summary_txt.Text.Replace("\n", vbCrLf)
         Summary_txt.Text = results
     End Sub
 

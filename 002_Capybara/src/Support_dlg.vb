@@ -31,7 +31,7 @@ Public Class Support_dlg
             ' The literal two-character "\n" becomes CR LF so the multiline box shows line breaks; the
             ' download blocks until done. When it fails, the box says so in place of the text.
             Try
-                SupportDoc_txt.Text = support_cli.DownloadString(URL).Replace("\n", Chr(13) & Chr(10))
+                SupportDoc_txt.Text = support_cli.DownloadString(URL).Replace("\n", vbCrLf)
             Catch ex As System.Net.WebException
                 SupportDoc_txt.Text = "This section could not be loaded: " & ex.Message
             End Try
