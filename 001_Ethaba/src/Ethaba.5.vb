@@ -158,24 +158,24 @@ Partial Public Class Ethaba
                     Dim Coordinates As String = CommandElements.Replace("(", "").Replace(")", "")
                     Dim XYCoordinates() As String = Coordinates.Split(",")
 
-                    MouseClicker("Left", LastProduce(XYCoordinates(0).ToString), LastProduce(XYCoordinates(1).ToString))
-                    WriteDebug("Left-clicking at " & XYCoordinates(0).ToString & ", " & XYCoordinates(1).ToString & "...")
+                    MouseClicker("Left", LastProduce(XYCoordinates(0)), LastProduce(XYCoordinates(1)))
+                    WriteDebug("Left-clicking at " & XYCoordinates(0) & ", " & XYCoordinates(1) & "...")
                 ElseIf ActionWord.Contains(FunRClick) Or ActionWord.Contains(FunRClick.ToLower) Then
                     ' Same parsing as the left click above.
                     Dim CommandElements As String = Command.Substring(FunRClick.Length)
                     Dim Coordinates As String = CommandElements.Replace("(", "").Replace(")", "")
                     Dim XYCoordinates() As String = Coordinates.Split(",")
 
-                    MouseClicker("Right", LastProduce(XYCoordinates(0).ToString), LastProduce(XYCoordinates(1).ToString))
-                    WriteDebug("Right-clicking at " & XYCoordinates(0).ToString & ", " & XYCoordinates(1).ToString & "...")
+                    MouseClicker("Right", LastProduce(XYCoordinates(0)), LastProduce(XYCoordinates(1)))
+                    WriteDebug("Right-clicking at " & XYCoordinates(0) & ", " & XYCoordinates(1) & "...")
                     '''''''''''''''''''''''''
                 ElseIf ActionWord.Contains(FunURL) Or ActionWord.Contains(FunURL.ToLower) Then
-                    Dim Website As String = (Command.Replace(FunURL & "(", "").Replace(")", "").Replace(FunURL.ToLower & "(", ""))
+                    Dim Website As String = Command.Replace(FunURL & "(", "").Replace(")", "").Replace(FunURL.ToLower & "(", "")
                     'Catches URL and opens it in default web browser.
                     Process.Start(LastProduce(Website))
                     WriteDebug("Opening URL '" & Website & "'...")
                 ElseIf ActionWord.Contains(FunPlaySound) Or ActionWord.Contains(FunPlaySound.ToLower) Then
-                    Dim WAVFile As String = (Command.Replace(FunPlaySound & "(", "").Replace(")", "").Replace(FunPlaySound.ToLower & "(", ""))
+                    Dim WAVFile As String = Command.Replace(FunPlaySound & "(", "").Replace(")", "").Replace(FunPlaySound.ToLower & "(", "")
                     ' Background mode returns at once, so the script goes on while the sound
                     ' plays.
                     My.Computer.Audio.Play(LastProduce(WAVFile), AudioPlayMode.Background)
@@ -231,8 +231,8 @@ Partial Public Class Ethaba
                     Dim Coordinates As String = CommandElements.Replace("(", "").Replace(")", "")
                     Dim XYCoordinates() As String = Coordinates.Split(",")
                     'Will send the user's cursor to whatever location is required.
-                    SetCursorPos(XYCoordinates(0).ToString, XYCoordinates(1).ToString)
-                    WriteDebug("Cursor moved to " & XYCoordinates(0).ToString & ", " & XYCoordinates(1).ToString)
+                    SetCursorPos(XYCoordinates(0), XYCoordinates(1))
+                    WriteDebug("Cursor moved to " & XYCoordinates(0) & ", " & XYCoordinates(1))
                     '''''''''''''''''''''''''
                 ElseIf ActionWord.Contains(FunDrag) Or ActionWord.Contains(FunDrag.ToLower) Then
                     ' Needs four parts in the order x1,y1,x2,y2; e.g. the template (0,0,1,1) drags
@@ -241,13 +241,13 @@ Partial Public Class Ethaba
                     Dim Coordinates As String = CommandElements.Replace("(", "").Replace(")", "")
                     Dim XYCoordinates() As String = Coordinates.Split(",")
 
-                    SetCursorPos(LastProduce(XYCoordinates(0).ToString), LastProduce(XYCoordinates(1).ToString))
+                    SetCursorPos(LastProduce(XYCoordinates(0)), LastProduce(XYCoordinates(1)))
                     ' The button is pressed at the start point and released at the end point, with
                     ' no pause between.
                     mouse_event(MOUSEEVENTF_LEFTDOWN, 0, 0, 0, 0)
-                    SetCursorPos(LastProduce(XYCoordinates(2).ToString), LastProduce(XYCoordinates(3).ToString))
+                    SetCursorPos(LastProduce(XYCoordinates(2)), LastProduce(XYCoordinates(3)))
                     mouse_event(MOUSEEVENTF_LEFTUP, 0, 0, 0, 0)
-                    WriteDebug("Dragging from " & XYCoordinates(0).ToString & ", " & XYCoordinates(1).ToString & " to " & XYCoordinates(2).ToString & ", " & XYCoordinates(3).ToString)
+                    WriteDebug("Dragging from " & XYCoordinates(0) & ", " & XYCoordinates(1) & " to " & XYCoordinates(2) & ", " & XYCoordinates(3))
                     '''''''''''''''''''''''''
                 ElseIf ActionWord.Contains(FunKeys) Or ActionWord.Contains(FunKeys.ToLower) Then
                     Dim FunctionToPress As String = Command.Replace(FunKeys & "(", "").Replace(")", "").Replace(FunKeys.ToLower & "(", "")
@@ -336,7 +336,7 @@ Partial Public Class Ethaba
     Private Sub InsertCoordsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InsertCoordsToolStripMenuItem.Click
         ' Cursor.Position is read at the moment the menu item is clicked, so the inserted numbers
         ' are the screen position of the pointer then.
-        InsertText(CStr(Cursor.Position.X & "," & Cursor.Position.Y))
+        InsertText(Cursor.Position.X & "," & Cursor.Position.Y)
     End Sub
 
     'Puts text where you want it to go.

@@ -12,8 +12,7 @@ Public NotInheritable Class Information_dlg
     Private Sub Information_dlg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             Dim WebClientObj As New WebClient
-            Dim ExRate As String = WebClientObj.DownloadString("http://www.help-host.example/ethaba/AboutInfo.txt")
-            Description_txt.Text = ExRate
+            Description_txt.Text = WebClientObj.DownloadString("http://www.help-host.example/ethaba/AboutInfo.txt")
         Catch
         End Try
     End Sub

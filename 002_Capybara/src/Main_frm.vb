@@ -125,10 +125,8 @@ Public Class Main_frm
         End If
     End Sub
     Public Sub Sorting()
-        Dim result As String = Description_txt.Text.Replace("\n", vbCrLf)
-        Description_txt.Text = result
-        Dim results As String = Summary_txt.Text.Replace("\n", vbCrLf)
-        Summary_txt.Text = results
+        Description_txt.Text = Description_txt.Text.Replace("\n", vbCrLf)
+        Summary_txt.Text = Summary_txt.Text.Replace("\n", vbCrLf)
     End Sub
 
     Private Sub Choose_btn_Click(sender As System.Object, e As System.EventArgs) Handles ChooseIcon_btn.Click
