@@ -235,7 +235,7 @@ Partial Public Class Ethaba
         ' Stops edits while the timer reads lines by index.
         Code_rtf.Enabled = False
 
-        C = 0
+        CurrentLine = 0
         LineCount = Code_rtf.Lines.Count
         Compile_tmr.Start()
 
@@ -459,9 +459,9 @@ Partial Public Class Ethaba
         ' The interval is re-read on every tick, so a changed ReadingRate takes effect from the
         ' next line onward.
         Compile_tmr.Interval = ReadingRate
-        ' C has to stay below the number of lines. LineCount is taken when the run starts, and the
-        ' editor is disabled while running so the line count cannot change underneath it.
-        TheText = Code_rtf.Lines(C)
+        ' CurrentLine has to stay below the number of lines. LineCount is taken when the run starts,
+        ' and the editor is disabled while running so the line count cannot change underneath it.
+        TheText = Code_rtf.Lines(CurrentLine)
         ActOnGivenText(TheText)
 
         ' If IsAdv is cleared while a line is acted on, the same line runs again on the next tick.
@@ -469,10 +469,10 @@ Partial Public Class Ethaba
         If IsAdv = True Then
             ' After the last line execution wraps back to the first, so a script repeats until it
             ' is stopped.
-            If Not (C = LineCount - 1) Then
-                C += 1
+            If Not (CurrentLine = LineCount - 1) Then
+                CurrentLine += 1
             Else
-                C = 0
+                CurrentLine = 0
             End If
         End If
 
@@ -497,9 +497,9 @@ Partial Public Class Ethaba
         End Select
     End Sub
 
-    ' SETS LAST PRODUCE THAT RAN LKAST
+    ' REPLACES THE VARIABLES WITH THEIR VALUES
     '-----------------------------------------------------------------------------------------------------------------------------------
-    Function LastProduce(ByVal input As String)
+    Function ReplaceVariables(ByVal input As String)
 
         Dim dataOb As IDataObject = Clipboard.GetDataObject ' Copys from proper place
         ' Clipboard text is substituted last, so placeholder names inside the copied text are left

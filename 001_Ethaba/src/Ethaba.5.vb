@@ -42,17 +42,17 @@ Partial Public Class Ethaba
                 ' than CharacterIncount can never match, and it must start within that span. A
                 ' shorter line is tested whole.
                 If ActionWord.Contains(CommentsMarker) Then
-                    ' Comment lines are skipped at once instead of waiting for a timer tick. C
-                    ' moves to the next line and wraps to 0 after the last; e.g. with LineCount =
-                    ' 5 and C = 4 the next line is 0. That line runs in this same call, unless
-                    ' Skipped shows that every line has been passed over already: then nothing in
-                    ' the script runs, and the tick ends.
-                    If Not C = LineCount - 1 Then
-                        C = C + 1
+                    ' Comment lines are skipped at once instead of waiting for a timer tick.
+                    ' CurrentLine moves to the next line and wraps to 0 after the last; e.g. with
+                    ' LineCount = 5 and CurrentLine = 4 the next line is 0. That line runs in this
+                    ' same call, unless Skipped shows that every line has been passed over already:
+                    ' then nothing in the script runs, and the tick ends.
+                    If Not CurrentLine = LineCount - 1 Then
+                        CurrentLine = CurrentLine + 1
                     Else
-                        C = 0
+                        CurrentLine = 0
                     End If
-                    TheText = Code_rtf.Lines(C)
+                    TheText = Code_rtf.Lines(CurrentLine)
                     If Skipped < LineCount - 1 Then ActOnGivenText(TheText, Skipped + 1)
                     '''''''''''''''''''''''''
                 ElseIf ActionWord.Contains(FunWait) Or ActionWord.Contains(FunWait.ToLower) Then
@@ -69,7 +69,7 @@ Partial Public Class Ethaba
                     ' SendKeys.Send treats + ^ % ~ { } [ ] ( ) as key codes, so those characters
                     ' are not typed literally.
                     Dim Message As String = Command.Replace(FunType & "(", "").Replace(")", "").Replace(FunType.ToLower & "(", "")
-                    SendKeys.Send(LastProduce(Message))
+                    SendKeys.Send(ReplaceVariables(Message))
                     WriteDebug("Typing...")
                 ElseIf ActionWord.Contains(SubStop) Or ActionWord.Contains(SubStop.ToLower) Then
                     ProStop()
@@ -81,7 +81,7 @@ Partial Public Class Ethaba
                         ' The clipboard matches if it equals the expanded argument or the expanded
                         ' lower-cased argument; otherwise the comparison is case-sensitive. A
                         ' clipboard with no text counts as no match.
-                        If LastProduce(VarElement) = iData.GetData(DataFormats.Text) Or LastProduce(VarElement.ToLower) = iData.GetData(DataFormats.Text) Then
+                        If ReplaceVariables(VarElement) = iData.GetData(DataFormats.Text) Or ReplaceVariables(VarElement.ToLower) = iData.GetData(DataFormats.Text) Then
                             ' Every clipboard test ends by restarting Compile_tmr, with IsAdv
                             ' holding the result for the next tick.
                             IsAdv = True
@@ -100,7 +100,7 @@ Partial Public Class Ethaba
                     If iData IsNot Nothing AndAlso iData.GetDataPresent(DataFormats.Text) = True Then
                         ' True only when neither form is equal. With no text on the clipboard,
                         ' both this test and FunClip give False, while FunNotClipCon gives True.
-                        If Not LastProduce(VarElement) = iData.GetData(DataFormats.Text) And Not LastProduce(VarElement.ToLower) = iData.GetData(DataFormats.Text) Then
+                        If Not ReplaceVariables(VarElement) = iData.GetData(DataFormats.Text) And Not ReplaceVariables(VarElement.ToLower) = iData.GetData(DataFormats.Text) Then
                             IsAdv = True
                             Compile_tmr.Start()
                         Else
@@ -119,7 +119,7 @@ Partial Public Class Ethaba
                         Dim FullText As String = iData.GetData(DataFormats.Text)
                         ' Contains is case-sensitive and, unlike the equality tests, has no
                         ' lower-cased second try.
-                        If FullText.Contains(LastProduce(VarElement)) Then
+                        If FullText.Contains(ReplaceVariables(VarElement)) Then
                             IsAdv = False
                             Compile_tmr.Start()
                         Else
@@ -137,7 +137,7 @@ Partial Public Class Ethaba
                     Dim iData As IDataObject = Clipboard.GetDataObject
                     If iData IsNot Nothing AndAlso iData.GetDataPresent(DataFormats.Text) = True Then
                         Dim FullText As String = iData.GetData(DataFormats.Text)
-                        If FullText.Contains(LastProduce(VarElement)) Then
+                        If FullText.Contains(ReplaceVariables(VarElement)) Then
                             IsAdv = True
                             Compile_tmr.Start()
                         Else
@@ -158,7 +158,7 @@ Partial Public Class Ethaba
                     Dim Coordinates As String = CommandElements.Replace("(", "").Replace(")", "")
                     Dim XYCoordinates() As String = Coordinates.Split(",")
 
-                    MouseClicker("Left", LastProduce(XYCoordinates(0)), LastProduce(XYCoordinates(1)))
+                    MouseClicker("Left", ReplaceVariables(XYCoordinates(0)), ReplaceVariables(XYCoordinates(1)))
                     WriteDebug("Left-clicking at " & XYCoordinates(0) & ", " & XYCoordinates(1) & "...")
                 ElseIf ActionWord.Contains(FunRClick) Or ActionWord.Contains(FunRClick.ToLower) Then
                     ' Same parsing as the left click above.
@@ -166,24 +166,24 @@ Partial Public Class Ethaba
                     Dim Coordinates As String = CommandElements.Replace("(", "").Replace(")", "")
                     Dim XYCoordinates() As String = Coordinates.Split(",")
 
-                    MouseClicker("Right", LastProduce(XYCoordinates(0)), LastProduce(XYCoordinates(1)))
+                    MouseClicker("Right", ReplaceVariables(XYCoordinates(0)), ReplaceVariables(XYCoordinates(1)))
                     WriteDebug("Right-clicking at " & XYCoordinates(0) & ", " & XYCoordinates(1) & "...")
                     '''''''''''''''''''''''''
                 ElseIf ActionWord.Contains(FunURL) Or ActionWord.Contains(FunURL.ToLower) Then
                     Dim Website As String = Command.Replace(FunURL & "(", "").Replace(")", "").Replace(FunURL.ToLower & "(", "")
                     'Catches URL and opens it in default web browser.
-                    Process.Start(LastProduce(Website))
+                    Process.Start(ReplaceVariables(Website))
                     WriteDebug("Opening URL '" & Website & "'...")
                 ElseIf ActionWord.Contains(FunPlaySound) Or ActionWord.Contains(FunPlaySound.ToLower) Then
                     Dim WAVFile As String = Command.Replace(FunPlaySound & "(", "").Replace(")", "").Replace(FunPlaySound.ToLower & "(", "")
                     ' Background mode returns at once, so the script goes on while the sound
                     ' plays.
-                    My.Computer.Audio.Play(LastProduce(WAVFile), AudioPlayMode.Background)
+                    My.Computer.Audio.Play(ReplaceVariables(WAVFile), AudioPlayMode.Background)
                     WriteDebug("Playing WAV file '" & WAVFile & "'...")
                 ElseIf ActionWord.Contains(FunOpen) Or ActionWord.Contains(FunOpen.ToLower) Then
                     Dim File As String = Command.Replace(FunOpen & "(", "").Replace(")", "").Replace(FunOpen.ToLower & "(", "")
                     'Opens any normal file up, whether it be a .txt, .doc, .png... etc.
-                    Process.Start(LastProduce(File))
+                    Process.Start(ReplaceVariables(File))
                     WriteDebug("Opening file/folder '" & File & "'...")
                 ElseIf ActionWord.Contains(FunDoCopy) Or ActionWord.Contains(FunDoCopy.ToLower) Then
                     SendKeys.Send("^c")
@@ -195,20 +195,20 @@ Partial Public Class Ethaba
                 ElseIf ActionWord.Contains(FunDelDir) Or ActionWord.Contains(FunDelDir.ToLower) Then
                     Dim FileToDelete As String = Command.Replace(FunDelDir & "(", "").Replace(")", "").Replace(FunDelDir.ToLower & "(", "")
                     '...deletes a directory.
-                    If IO.Directory.Exists(LastProduce(FileToDelete)) Then
+                    If IO.Directory.Exists(ReplaceVariables(FileToDelete)) Then
                         ' Directory.Delete without the recursive flag throws on a folder that is
                         ' not empty, and that lands in the Catch below.
-                        IO.Directory.Delete(LastProduce(FileToDelete))
-                        WriteDebug("Deleting '" & LastProduce(FileToDelete) & "'...")
+                        IO.Directory.Delete(ReplaceVariables(FileToDelete))
+                        WriteDebug("Deleting '" & ReplaceVariables(FileToDelete) & "'...")
                     Else
                         WriteDebug("ERROR: Unable to delete a non-existent directory!")
                     End If
                 ElseIf ActionWord.Contains(FunDelObj) Or ActionWord.Contains(FunDelObj.ToLower) Then
                     Dim FileToDelete As String = Command.Replace(FunDelObj & "(", "").Replace(")", "").Replace(FunDelObj.ToLower & "(", "")
                     '...deletes a file. Reports an error if the file does not exist.
-                    If IO.File.Exists(LastProduce(FileToDelete)) Then
-                        IO.File.Delete(LastProduce(FileToDelete))
-                        WriteDebug("Deleting '" & LastProduce(FileToDelete) & "'...")
+                    If IO.File.Exists(ReplaceVariables(FileToDelete)) Then
+                        IO.File.Delete(ReplaceVariables(FileToDelete))
+                        WriteDebug("Deleting '" & ReplaceVariables(FileToDelete) & "'...")
                     Else
                         WriteDebug("ERROR: Unable to delete a non-existent object!")
                     End If
@@ -216,17 +216,17 @@ Partial Public Class Ethaba
                 ElseIf ActionWord.Contains(FunCreDir) Or ActionWord.Contains(FunCreDir.ToLower) Then
                     Dim NewDirName As String = Command.Replace(FunCreDir & "(", "").Replace(")", "").Replace(FunCreDir.ToLower & "(", "")
                     'Creates a given folder. Reports an error if the folder already exists.
-                    If Not IO.Directory.Exists(LastProduce(NewDirName)) Then
-                        IO.Directory.CreateDirectory(LastProduce(NewDirName))
-                        WriteDebug("Creating '" & LastProduce(NewDirName) & "'...")
+                    If Not IO.Directory.Exists(ReplaceVariables(NewDirName)) Then
+                        IO.Directory.CreateDirectory(ReplaceVariables(NewDirName))
+                        WriteDebug("Creating '" & ReplaceVariables(NewDirName) & "'...")
                     Else
                         WriteDebug("ERROR: Cannot create a folder where one already exists!")
                     End If
                     '''''''''''''''''''''''''
                 ElseIf ActionWord.Contains(FunMovCur) Or ActionWord.Contains(FunMovCur.ToLower) Then
-                    ' Unlike the click and drag branches, the parts do not go through LastProduce,
-                    ' so only literal numbers work here. They are converted to Integer for
-                    ' SetCursorPos.
+                    ' Unlike the click and drag branches, the parts do not go through
+                    ' ReplaceVariables, so only literal numbers work here. They are converted to
+                    ' Integer for SetCursorPos.
                     Dim CommandElements As String = Command.Replace(FunMovCur & "(", "").Replace(")", "").Replace(FunMovCur.ToLower & "(", "")
                     Dim Coordinates As String = CommandElements.Replace("(", "").Replace(")", "")
                     Dim XYCoordinates() As String = Coordinates.Split(",")
@@ -241,11 +241,11 @@ Partial Public Class Ethaba
                     Dim Coordinates As String = CommandElements.Replace("(", "").Replace(")", "")
                     Dim XYCoordinates() As String = Coordinates.Split(",")
 
-                    SetCursorPos(LastProduce(XYCoordinates(0)), LastProduce(XYCoordinates(1)))
+                    SetCursorPos(ReplaceVariables(XYCoordinates(0)), ReplaceVariables(XYCoordinates(1)))
                     ' The button is pressed at the start point and released at the end point, with
                     ' no pause between.
                     mouse_event(MOUSEEVENTF_LEFTDOWN, 0, 0, 0, 0)
-                    SetCursorPos(LastProduce(XYCoordinates(2)), LastProduce(XYCoordinates(3)))
+                    SetCursorPos(ReplaceVariables(XYCoordinates(2)), ReplaceVariables(XYCoordinates(3)))
                     mouse_event(MOUSEEVENTF_LEFTUP, 0, 0, 0, 0)
                     WriteDebug("Dragging from " & XYCoordinates(0) & ", " & XYCoordinates(1) & " to " & XYCoordinates(2) & ", " & XYCoordinates(3))
                     '''''''''''''''''''''''''
@@ -294,19 +294,19 @@ Partial Public Class Ethaba
                 Else
                     ' Lines that match no command are skipped the same way as comments, so an
                     ' unknown word is passed over without any message.
-                    If Not C = LineCount - 1 Then
-                        C = C + 1
+                    If Not CurrentLine = LineCount - 1 Then
+                        CurrentLine = CurrentLine + 1
                     Else
-                        C = 0
+                        CurrentLine = 0
                     End If
-                    TheText = Code_rtf.Lines(C)
+                    TheText = Code_rtf.Lines(CurrentLine)
                     If Skipped < LineCount - 1 Then ActOnGivenText(TheText, Skipped + 1)
                 End If
             End If
         Catch ex As Exception
 
             ' Every failure, from parsing to file access, becomes this one message. The exception
-            ' text is not logged, and C stays where it was.
+            ' text is not logged, and CurrentLine stays where it was.
             WriteDebug("An error occured...")
         End Try
 

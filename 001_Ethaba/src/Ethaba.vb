@@ -173,7 +173,7 @@ Partial Public Class Ethaba
     Public Running As Boolean
     Public CodeWhenSaved As String
     Public LineCount As Integer = 0
-    Public C As Integer = 0
+    Public CurrentLine As Integer = 0
     Public TheText As String
     Public IsAdv As Boolean = True
 

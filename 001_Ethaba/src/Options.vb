@@ -94,7 +94,7 @@ Public Class Options
         Choose_btn.Enabled = HighlightSyntax_chk.Checked
     End Sub
 
-    Private Sub ChooseFont_btn_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChooseFont_btn.Click
+    Private Sub ChooseFont_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChooseFont_btn.Click
         If Fonts_fdg.ShowDialog = Windows.Forms.DialogResult.OK Then
             TextFont = Fonts_fdg.Font
             ' Reset starts disabled in the designer and is enabled only once a font has been
@@ -105,7 +105,7 @@ Public Class Options
         End If
     End Sub
 
-    Private Sub FontReset_btn_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontReset_btn.Click
+    Private Sub FontReset_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontReset_btn.Click
         ' Disabling Reset again puts the button back in its initial state until another font is
         ' chosen.
         TextFont = StandardFont
