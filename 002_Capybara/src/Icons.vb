@@ -13,12 +13,12 @@ Public Class Icons
 
     Private Sub Icons_lsv_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Icons_lsv.SelectedIndexChanged
         Try
-            Dim valuetext As String
+            Dim TechName As String
             ' Deselecting also raises this event with no items, so this index throws; the
             ' exception is caught and the previous path stays.
-            valuetext = Icons_lsv.SelectedItems(0).Text
+            TechName = Icons_lsv.SelectedItems(0).Text
             ' "Steam Power" gives ui\techs\steam_power\steam_power.
-            URL_txt.Text = "ui\techs\" & valuetext.Replace(" ", "_").ToLower & "\" & valuetext.Replace(" ", "_").ToLower
+            URL_txt.Text = "ui\techs\" & TechName.Replace(" ", "_").ToLower & "\" & TechName.Replace(" ", "_").ToLower
         Catch ex As Exception
 
         End Try

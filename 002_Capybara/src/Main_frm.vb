@@ -22,17 +22,17 @@ Public Class Main_frm
         End If
     End Sub
     Public Sub SaveFile()
-        Dim Descript As String
-        Dim LoadDescr As String
+        Dim DescriptionText As String
+        Dim SummaryText As String
         If CodeConvert = True Then
             ' Line breaks (CRLF, or LF alone as a typed break may come) become a literal \n so
             ' multi-line text fits in one attribute value. For example, "A" CRLF "B" is saved as
-            ' "A\nB". Sorting reverses this on open.
-            LoadDescr = Summary_txt.Text.Replace(vbCrLf, "\n").Replace(vbLf, "\n")
-            Descript = Description_txt.Text.Replace(vbCrLf, "\n").Replace(vbLf, "\n")
+            ' "A\nB". RestoreLineBreaks reverses this on open.
+            SummaryText = Summary_txt.Text.Replace(vbCrLf, "\n").Replace(vbLf, "\n")
+            DescriptionText = Description_txt.Text.Replace(vbCrLf, "\n").Replace(vbLf, "\n")
         Else
-            LoadDescr = Summary_txt.Text
-            Descript = Description_txt.Text
+            SummaryText = Summary_txt.Text
+            DescriptionText = Description_txt.Text
         End If
         ' This overwrites the whole file rather than appending.
         Dim Write As New System.IO.StreamWriter(CurFileURL)
@@ -41,7 +41,7 @@ Public Class Main_frm
         ' 0, 1, 2, 4 and 5. Reordering them here changes which casing OpenFile reads. Summary_txt
         ' goes to detailsText and Description_txt goes to loadDetailsText. Each value is escaped
         ' (& < > " ') so that the file stays well-formed XML.
-        Write.Write(XMLHead & vbCrLf & "<mapinfo" & vbCrLf & "detailsText = " & Par & System.Security.SecurityElement.Escape(LoadDescr) & Par & vbCrLf & "imagepath = " & Par & System.Security.SecurityElement.Escape(IconSource_txt.Text) & Par & vbCrLf & "displayname = " & Par & System.Security.SecurityElement.Escape(DisplayName_txt.Text) & Par & vbCrLf & "cannotReplace = " & Par & Par & vbCrLf & "loadDetailsText = " & Par & System.Security.SecurityElement.Escape(Descript) & Par & vbCrLf & "loadBackground = " & Par & System.Security.SecurityElement.Escape(Background_txt.Text) & Par & ">" & vbCrLf & "<loadss>" & System.Security.SecurityElement.Escape(LoadImage_txt.Text) & "</loadss>" & vbCrLf & "</mapinfo>")
+        Write.Write(XMLHead & vbCrLf & "<mapinfo" & vbCrLf & "detailsText = " & Par & System.Security.SecurityElement.Escape(SummaryText) & Par & vbCrLf & "imagepath = " & Par & System.Security.SecurityElement.Escape(IconSource_txt.Text) & Par & vbCrLf & "displayname = " & Par & System.Security.SecurityElement.Escape(DisplayName_txt.Text) & Par & vbCrLf & "cannotReplace = " & Par & Par & vbCrLf & "loadDetailsText = " & Par & System.Security.SecurityElement.Escape(DescriptionText) & Par & vbCrLf & "loadBackground = " & Par & System.Security.SecurityElement.Escape(Background_txt.Text) & Par & ">" & vbCrLf & "<loadss>" & System.Security.SecurityElement.Escape(LoadImage_txt.Text) & "</loadss>" & vbCrLf & "</mapinfo>")
         Write.Close()
     End Sub
     Public Sub OpenFile()
@@ -55,57 +55,57 @@ Public Class Main_frm
             CurFileURL = ""
             Me.Text = ProgName
             Dim Reader As New StreamReader(SelectMap.RMDir & "\" & SelectMap.Maps_lsv.SelectedItems(0).Text & ".xml")
-            Dim lines As String = Reader.ReadToEnd
+            Dim FileText As String = Reader.ReadToEnd
             Reader.Close()
-            For Each Nodes As XmlNode In Doc.SelectNodes("mapinfo")
+            For Each Node As XmlNode In Doc.SelectNodes("mapinfo")
                 ' This is a text search over the whole file, not an attribute lookup. It can match
                 ' the word anywhere in the file.
-                If lines.Contains("displayName") Or lines.Contains("displayname") Then
+                If FileText.Contains("displayName") Or FileText.Contains("displayname") Then
                     ' Whichever casing is not at this position is read. A file with fewer
                     ' attributes throws here, and the Catch shows the error message.
-                    If Nodes.Attributes.Item(2).Name = "displayName" Then
-                        DisplayName_txt.Text = Nodes.Attributes("displayName").Value
+                    If Node.Attributes.Item(2).Name = "displayName" Then
+                        DisplayName_txt.Text = Node.Attributes("displayName").Value
                     Else
-                        DisplayName_txt.Text = Nodes.Attributes("displayname").Value
+                        DisplayName_txt.Text = Node.Attributes("displayname").Value
                     End If
                 End If
-                If lines.Contains("loadDetailsText") Or lines.Contains("loaddetailstext") Then
-                    If Nodes.Attributes.Item(4).Name = "loadDetailsText" Then
-                        Description_txt.Text = Nodes.Attributes("loadDetailsText").Value
+                If FileText.Contains("loadDetailsText") Or FileText.Contains("loaddetailstext") Then
+                    If Node.Attributes.Item(4).Name = "loadDetailsText" Then
+                        Description_txt.Text = Node.Attributes("loadDetailsText").Value
                     Else
-                        Description_txt.Text = Nodes.Attributes("loaddetailstext").Value
+                        Description_txt.Text = Node.Attributes("loaddetailstext").Value
                     End If
                 End If
-                If lines.Contains("loadBackground") Or lines.Contains("loadbackground") Then
-                    If Nodes.Attributes.Item(5).Name = "loadBackground" Then
-                        Background_txt.Text = Nodes.Attributes("loadBackground").Value
+                If FileText.Contains("loadBackground") Or FileText.Contains("loadbackground") Then
+                    If Node.Attributes.Item(5).Name = "loadBackground" Then
+                        Background_txt.Text = Node.Attributes("loadBackground").Value
                     Else
-                        Background_txt.Text = Nodes.Attributes("loadbackground").Value
+                        Background_txt.Text = Node.Attributes("loadbackground").Value
                     End If
                 End If
-                If lines.Contains("imagepath") Or lines.Contains("imagePath") Then
-                    If Nodes.Attributes.Item(1).Name = "imagepath" Then
-                        IconSource_txt.Text = Nodes.Attributes("imagepath").Value
+                If FileText.Contains("imagepath") Or FileText.Contains("imagePath") Then
+                    If Node.Attributes.Item(1).Name = "imagepath" Then
+                        IconSource_txt.Text = Node.Attributes("imagepath").Value
                     Else
-                        IconSource_txt.Text = Nodes.Attributes("imagePath").Value
+                        IconSource_txt.Text = Node.Attributes("imagePath").Value
                     End If
                 End If
-                If lines.Contains("detailsText") Or lines.Contains("detailstext") Then
-                    If Nodes.Attributes.Item(0).Name = "detailsText" Then
-                        Summary_txt.Text = Nodes.Attributes("detailsText").Value
+                If FileText.Contains("detailsText") Or FileText.Contains("detailstext") Then
+                    If Node.Attributes.Item(0).Name = "detailsText" Then
+                        Summary_txt.Text = Node.Attributes("detailsText").Value
                     Else
-                        Summary_txt.Text = Nodes.Attributes("detailstext").Value
+                        Summary_txt.Text = Node.Attributes("detailstext").Value
                     End If
                 End If
             Next
-            If lines.Contains("<loadss>") Then
+            If FileText.Contains("<loadss>") Then
                 Dim Source As System.Xml.XmlNodeList
                 Source = Doc.GetElementsByTagName("loadss")
                 ' Only the first loadss element is read.
                 LoadImage_txt.Text = Source(0).InnerText
             End If
             ' This runs only when CodeConvert is set, mirroring the conversion done in SaveFile.
-            If CodeConvert = True Then Sorting()
+            If CodeConvert = True Then RestoreLineBreaks()
             CurFileURL = SelectMap.RMDir & "\" & SelectMap.Maps_lsv.SelectedItems(0).Text & ".xml"
             CurShort = SelectMap.Maps_lsv.SelectedItems(0).Text
             Me.Text = ProgName & " - " & "[" & CurShort & "]"
@@ -124,12 +124,12 @@ Public Class Main_frm
             OpenFile()
         End If
     End Sub
-    Public Sub Sorting()
+    Public Sub RestoreLineBreaks()
         Description_txt.Text = Description_txt.Text.Replace("\n", vbCrLf)
         Summary_txt.Text = Summary_txt.Text.Replace("\n", vbCrLf)
     End Sub
 
-    Private Sub Choose_btn_Click(sender As System.Object, e As System.EventArgs) Handles ChooseIcon_btn.Click
+    Private Sub ChooseIcon_btn_Click(sender As System.Object, e As System.EventArgs) Handles ChooseIcon_btn.Click
         Dim result As DialogResult = Icons.ShowDialog()
         If result = DialogResult.OK Then
             ' An empty choice keeps the current icon path.

@@ -10,7 +10,7 @@ Public Class ThemeChooser
         Me.Close()
     End Sub
 
-    Private Sub BuildingChooser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ThemeChooser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Setting the index raises SelectedIndexChanged, which rebuilds the image list for "Maps".
         Theme_cmb.SelectedIndex = 0
     End Sub
