@@ -1,6 +1,8 @@
 Partial Class Ethaba
     Inherits System.Windows.Forms.Form
 
+#Region " Windows Form Designer generated code "
+
     Friend WithEvents EnterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DeleteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -43,4 +45,7 @@ Partial Class Ethaba
     Friend WithEvents Undo_tsm As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Paste_tsm As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Copy_tsm As System.Windows.Forms.ToolStripMenuItem
+
+#End Region
+
 End Class

@@ -8,8 +8,8 @@ Public Class Main_frm
     Public MyVer As Integer = 1000
     Public CodeConvert As Boolean = True
     Public HideSelection As Boolean = False
-    Public Par As String = ControlChars.Quote
-    Public XMLHead As String = "<?xml version = " & Par & "1.0" & Par & " encoding = " & Par & "UTF-8" & Par & "?>"
+    Public Quote As String = ControlChars.Quote
+    Public XMLHead As String = "<?xml version = " & Quote & "1.0" & Quote & " encoding = " & Quote & "UTF-8" & Quote & "?>"
 
     Public Sub SaveSequence()
         ' An empty CurFileURL means no map is open. Delete_pic_Click resets it to empty.
@@ -41,7 +41,7 @@ Public Class Main_frm
         ' 0, 1, 2, 4 and 5. Reordering them here changes which casing OpenFile reads. Summary_txt
         ' goes to detailsText and Description_txt goes to loadDetailsText. Each value is escaped
         ' (& < > " ') so that the file stays well-formed XML.
-        Write.Write(XMLHead & vbCrLf & "<mapinfo" & vbCrLf & "detailsText = " & Par & System.Security.SecurityElement.Escape(SummaryText) & Par & vbCrLf & "imagepath = " & Par & System.Security.SecurityElement.Escape(IconSource_txt.Text) & Par & vbCrLf & "displayname = " & Par & System.Security.SecurityElement.Escape(DisplayName_txt.Text) & Par & vbCrLf & "cannotReplace = " & Par & Par & vbCrLf & "loadDetailsText = " & Par & System.Security.SecurityElement.Escape(DescriptionText) & Par & vbCrLf & "loadBackground = " & Par & System.Security.SecurityElement.Escape(Background_txt.Text) & Par & ">" & vbCrLf & "<loadss>" & System.Security.SecurityElement.Escape(LoadImage_txt.Text) & "</loadss>" & vbCrLf & "</mapinfo>")
+        Write.Write(XMLHead & vbCrLf & "<mapinfo" & vbCrLf & "detailsText = " & Quote & System.Security.SecurityElement.Escape(SummaryText) & Quote & vbCrLf & "imagepath = " & Quote & System.Security.SecurityElement.Escape(IconSource_txt.Text) & Quote & vbCrLf & "displayname = " & Quote & System.Security.SecurityElement.Escape(DisplayName_txt.Text) & Quote & vbCrLf & "cannotReplace = " & Quote & Quote & vbCrLf & "loadDetailsText = " & Quote & System.Security.SecurityElement.Escape(DescriptionText) & Quote & vbCrLf & "loadBackground = " & Quote & System.Security.SecurityElement.Escape(Background_txt.Text) & Quote & ">" & vbCrLf & "<loadss>" & System.Security.SecurityElement.Escape(LoadImage_txt.Text) & "</loadss>" & vbCrLf & "</mapinfo>")
         Write.Close()
     End Sub
     Public Sub OpenFile()
