@@ -372,7 +372,7 @@ Partial Public Class Ethaba
         InsertText(FunKeys & "(" & KeyDelete & ")")
     End Sub
 
-    Private Sub BaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BaToolStripMenuItem.Click
+    Private Sub BackspaceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackspaceToolStripMenuItem.Click
         InsertText(FunKeys & "(" & KeyBackspace & ")")
     End Sub
 
@@ -388,7 +388,7 @@ Partial Public Class Ethaba
         InsertText(FunKeys & "(" & KeyEnd & ")")
     End Sub
 
-    Private Sub BackspaceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackspaceToolStripMenuItem.Click
+    Private Sub HomeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomeToolStripMenuItem.Click
         InsertText(FunKeys & "(" & KeyHome & ")")
     End Sub
 

@@ -5,12 +5,12 @@ Partial Class Ethaba
 
     Friend WithEvents EnterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DeleteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BackspaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PrintScreenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EscapeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EndToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BackspaceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HomeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ArrowKeysToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LeftToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RightToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents UpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

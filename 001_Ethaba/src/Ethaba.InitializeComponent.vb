@@ -24,12 +24,12 @@ Partial Public Class Ethaba
         Me.KeysToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EnterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DeleteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.BaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.BackspaceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PrintScreenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EscapeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EndToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.BackspaceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.HomeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ArrowKeysToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.LeftToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.RightToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.UpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -208,7 +208,7 @@ Partial Public Class Ethaba
         '
         'KeysToolStripMenuItem
         '
-        Me.KeysToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EnterToolStripMenuItem, Me.DeleteToolStripMenuItem, Me.BaToolStripMenuItem, Me.PrintScreenToolStripMenuItem, Me.EscapeToolStripMenuItem, Me.EndToolStripMenuItem, Me.BackspaceToolStripMenuItem, Me.ToolStripMenuItem2, Me.CapsLockToolStripMenuItem, Me.BreakToolStripMenuItem, Me.PageDownToolStripMenuItem, Me.PageUpToolStripMenuItem, Me.FunctionsToolStripMenuItem})
+        Me.KeysToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EnterToolStripMenuItem, Me.DeleteToolStripMenuItem, Me.BackspaceToolStripMenuItem, Me.PrintScreenToolStripMenuItem, Me.EscapeToolStripMenuItem, Me.EndToolStripMenuItem, Me.HomeToolStripMenuItem, Me.ArrowKeysToolStripMenuItem, Me.CapsLockToolStripMenuItem, Me.BreakToolStripMenuItem, Me.PageDownToolStripMenuItem, Me.PageUpToolStripMenuItem, Me.FunctionsToolStripMenuItem})
         Me.KeysToolStripMenuItem.Image = My.Resources.Resources.icon_10
         Me.KeysToolStripMenuItem.Name = "KeysToolStripMenuItem"
         Me.KeysToolStripMenuItem.Size = New System.Drawing.Size(102, 22)
@@ -229,12 +229,12 @@ Partial Public Class Ethaba
         Me.DeleteToolStripMenuItem.Size = New System.Drawing.Size(150, 22)
         Me.DeleteToolStripMenuItem.Text = "&Delete"
         '
-        'BaToolStripMenuItem
+        'BackspaceToolStripMenuItem
         '
-        Me.BaToolStripMenuItem.Image = CType(resources.GetObject("BaToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.BaToolStripMenuItem.Name = "BaToolStripMenuItem"
-        Me.BaToolStripMenuItem.Size = New System.Drawing.Size(150, 22)
-        Me.BaToolStripMenuItem.Text = "&Backspace"
+        Me.BackspaceToolStripMenuItem.Image = CType(resources.GetObject("BackspaceToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.BackspaceToolStripMenuItem.Name = "BackspaceToolStripMenuItem"
+        Me.BackspaceToolStripMenuItem.Size = New System.Drawing.Size(150, 22)
+        Me.BackspaceToolStripMenuItem.Text = "&Backspace"
         '
         'PrintScreenToolStripMenuItem
         '
@@ -257,20 +257,20 @@ Partial Public Class Ethaba
         Me.EndToolStripMenuItem.Size = New System.Drawing.Size(150, 22)
         Me.EndToolStripMenuItem.Text = "&End"
         '
-        'BackspaceToolStripMenuItem
+        'HomeToolStripMenuItem
         '
-        Me.BackspaceToolStripMenuItem.Image = CType(resources.GetObject("BackspaceToolStripMenuItem.Image"), System.Drawing.Image)
-        Me.BackspaceToolStripMenuItem.Name = "BackspaceToolStripMenuItem"
-        Me.BackspaceToolStripMenuItem.Size = New System.Drawing.Size(150, 22)
-        Me.BackspaceToolStripMenuItem.Text = "&Home"
+        Me.HomeToolStripMenuItem.Image = CType(resources.GetObject("HomeToolStripMenuItem.Image"), System.Drawing.Image)
+        Me.HomeToolStripMenuItem.Name = "HomeToolStripMenuItem"
+        Me.HomeToolStripMenuItem.Size = New System.Drawing.Size(150, 22)
+        Me.HomeToolStripMenuItem.Text = "&Home"
         '
-        'ToolStripMenuItem2
+        'ArrowKeysToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LeftToolStripMenuItem, Me.RightToolStripMenuItem, Me.UpToolStripMenuItem, Me.DownToolStripMenuItem})
-        Me.ToolStripMenuItem2.Image = My.Resources.Resources.icon_10
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(150, 22)
-        Me.ToolStripMenuItem2.Text = "&Arrow Keys"
+        Me.ArrowKeysToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LeftToolStripMenuItem, Me.RightToolStripMenuItem, Me.UpToolStripMenuItem, Me.DownToolStripMenuItem})
+        Me.ArrowKeysToolStripMenuItem.Image = My.Resources.Resources.icon_10
+        Me.ArrowKeysToolStripMenuItem.Name = "ArrowKeysToolStripMenuItem"
+        Me.ArrowKeysToolStripMenuItem.Size = New System.Drawing.Size(150, 22)
+        Me.ArrowKeysToolStripMenuItem.Text = "&Arrow Keys"
         '
         'LeftToolStripMenuItem
         '

@@ -26,7 +26,7 @@ Partial Class Information_dlg
         Me.EthabaIcon_pic = New System.Windows.Forms.PictureBox()
         Me.Ethaba_lbl = New System.Windows.Forms.Label()
         Me.Description_txt = New System.Windows.Forms.TextBox()
-        Me.Spnsor_lnk = New System.Windows.Forms.LinkLabel()
+        Me.Sponsor_lnk = New System.Windows.Forms.LinkLabel()
         CType(Me.EthabaIcon_pic, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
@@ -70,24 +70,24 @@ Partial Class Information_dlg
         Me.Description_txt.Text = resources.GetString("Description_txt.Text")
         Me.Description_txt.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
-        'Spnsor_lnk
+        'Sponsor_lnk
         '
-        Me.Spnsor_lnk.ActiveLinkColor = System.Drawing.Color.DarkGray
-        Me.Spnsor_lnk.AutoSize = True
-        Me.Spnsor_lnk.LinkColor = System.Drawing.Color.DimGray
-        Me.Spnsor_lnk.Location = New System.Drawing.Point(12, 298)
-        Me.Spnsor_lnk.Name = "Spnsor_lnk"
-        Me.Spnsor_lnk.Size = New System.Drawing.Size(127, 13)
-        Me.Spnsor_lnk.TabIndex = 3
-        Me.Spnsor_lnk.TabStop = True
-        Me.Spnsor_lnk.Text = "Great Web Hosting Offer"
+        Me.Sponsor_lnk.ActiveLinkColor = System.Drawing.Color.DarkGray
+        Me.Sponsor_lnk.AutoSize = True
+        Me.Sponsor_lnk.LinkColor = System.Drawing.Color.DimGray
+        Me.Sponsor_lnk.Location = New System.Drawing.Point(12, 298)
+        Me.Sponsor_lnk.Name = "Sponsor_lnk"
+        Me.Sponsor_lnk.Size = New System.Drawing.Size(127, 13)
+        Me.Sponsor_lnk.TabIndex = 3
+        Me.Sponsor_lnk.TabStop = True
+        Me.Sponsor_lnk.Text = "Great Web Hosting Offer"
         '
         'Information_dlg
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(414, 320)
-        Me.Controls.Add(Me.Spnsor_lnk)
+        Me.Controls.Add(Me.Sponsor_lnk)
         Me.Controls.Add(Me.Description_txt)
         Me.Controls.Add(Me.Ethaba_lbl)
         Me.Controls.Add(Me.EthabaIcon_pic)
@@ -109,5 +109,5 @@ Partial Class Information_dlg
     Friend WithEvents EthabaIcon_pic As System.Windows.Forms.PictureBox
     Friend WithEvents Ethaba_lbl As System.Windows.Forms.Label
     Friend WithEvents Description_txt As System.Windows.Forms.TextBox
-    Friend WithEvents Spnsor_lnk As System.Windows.Forms.LinkLabel
+    Friend WithEvents Sponsor_lnk As System.Windows.Forms.LinkLabel
 End Class

@@ -17,7 +17,7 @@ Public NotInheritable Class Information_dlg
         End Try
     End Sub
 
-    Private Sub Spnsor_lnk_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Spnsor_lnk.LinkClicked
+    Private Sub Sponsor_lnk_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Sponsor_lnk.LinkClicked
         ' Opens the link with the system's default handler for URLs.
         System.Diagnostics.Process.Start("http://www.hosting-offer.example")
     End Sub

@@ -43,7 +43,7 @@ Partial Class Options
         Me.Interval_lbl = New System.Windows.Forms.Label()
         Me.Colours_cdg = New System.Windows.Forms.ColorDialog()
         Me.Fonts_fdg = New System.Windows.Forms.FontDialog()
-        Me.Spnsor_lnk = New System.Windows.Forms.LinkLabel()
+        Me.Sponsor_lnk = New System.Windows.Forms.LinkLabel()
         Me.TableLayoutPanel1.SuspendLayout()
         Me.Options_tbc.SuspendLayout()
         Me.Colours_tpg.SuspendLayout()
@@ -273,17 +273,17 @@ Partial Class Options
         Me.Fonts_fdg.Font = New System.Drawing.Font("Courier New", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Fonts_fdg.FontMustExist = True
         '
-        'Spnsor_lnk
+        'Sponsor_lnk
         '
-        Me.Spnsor_lnk.ActiveLinkColor = System.Drawing.Color.DarkGray
-        Me.Spnsor_lnk.AutoSize = True
-        Me.Spnsor_lnk.LinkColor = System.Drawing.Color.DimGray
-        Me.Spnsor_lnk.Location = New System.Drawing.Point(12, 239)
-        Me.Spnsor_lnk.Name = "Spnsor_lnk"
-        Me.Spnsor_lnk.Size = New System.Drawing.Size(127, 13)
-        Me.Spnsor_lnk.TabIndex = 4
-        Me.Spnsor_lnk.TabStop = True
-        Me.Spnsor_lnk.Text = "Great Web Hosting Offer"
+        Me.Sponsor_lnk.ActiveLinkColor = System.Drawing.Color.DarkGray
+        Me.Sponsor_lnk.AutoSize = True
+        Me.Sponsor_lnk.LinkColor = System.Drawing.Color.DimGray
+        Me.Sponsor_lnk.Location = New System.Drawing.Point(12, 239)
+        Me.Sponsor_lnk.Name = "Sponsor_lnk"
+        Me.Sponsor_lnk.Size = New System.Drawing.Size(127, 13)
+        Me.Sponsor_lnk.TabIndex = 4
+        Me.Sponsor_lnk.TabStop = True
+        Me.Sponsor_lnk.Text = "Great Web Hosting Offer"
         '
         'Options
         '
@@ -291,7 +291,7 @@ Partial Class Options
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.Cancel_Button
         Me.ClientSize = New System.Drawing.Size(346, 272)
-        Me.Controls.Add(Me.Spnsor_lnk)
+        Me.Controls.Add(Me.Sponsor_lnk)
         Me.Controls.Add(Me.Options_tbc)
         Me.Controls.Add(Me.TableLayoutPanel1)
         Me.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -340,6 +340,6 @@ Partial Class Options
     Friend WithEvents Font_lbl As System.Windows.Forms.Label
     Friend WithEvents ChooseFont_btn As System.Windows.Forms.Button
     Friend WithEvents HighlightSyntax_chk As System.Windows.Forms.CheckBox
-    Friend WithEvents Spnsor_lnk As System.Windows.Forms.LinkLabel
+    Friend WithEvents Sponsor_lnk As System.Windows.Forms.LinkLabel
 
 End Class

@@ -112,7 +112,7 @@ Public Class Options
         FontReset_btn.Enabled = False
     End Sub
 
-    Private Sub Spnsor_lnk_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Spnsor_lnk.LinkClicked
+    Private Sub Sponsor_lnk_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles Sponsor_lnk.LinkClicked
         System.Diagnostics.Process.Start("http://www.hosting-offer.example")
     End Sub
 End Class

@@ -32,7 +32,7 @@ Partial Class SelectMap
         Me.Info_lbl = New System.Windows.Forms.Label()
         Me.Refresh_btn = New System.Windows.Forms.Button()
         Me.Browse_btn = New System.Windows.Forms.Button()
-        Me.RMFnder_ofd = New System.Windows.Forms.FolderBrowserDialog()
+        Me.RMFinder_fbd = New System.Windows.Forms.FolderBrowserDialog()
         Me.Hosting_lnk = New System.Windows.Forms.LinkLabel()
         Me.TableLayoutPanel1.SuspendLayout()
         Me.SuspendLayout()
@@ -130,9 +130,9 @@ Partial Class SelectMap
         Me.Browse_btn.Text = "Browse..."
         Me.Browse_btn.UseVisualStyleBackColor = True
         '
-        'RMFnder_ofd
+        'RMFinder_fbd
         '
-        Me.RMFnder_ofd.Description = "Locate the AoE3 'RM' folder."
+        Me.RMFinder_fbd.Description = "Locate the AoE3 'RM' folder."
         '
         'Hosting_lnk
         '
@@ -182,7 +182,7 @@ Partial Class SelectMap
     Friend WithEvents Info_lbl As System.Windows.Forms.Label
     Friend WithEvents Refresh_btn As System.Windows.Forms.Button
     Friend WithEvents Browse_btn As System.Windows.Forms.Button
-    Friend WithEvents RMFnder_ofd As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents RMFinder_fbd As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents LastModified_cmn As System.Windows.Forms.ColumnHeader
     Friend WithEvents Hosting_lnk As System.Windows.Forms.LinkLabel
 

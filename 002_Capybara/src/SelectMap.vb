@@ -30,9 +30,9 @@ Public Class SelectMap
         ' dialog.
         If Not Directory.Exists(RMDir) Then
             If FolderPrompt_dlg.ShowDialog = Windows.Forms.DialogResult.OK Then
-                If RMFnder_ofd.ShowDialog = Windows.Forms.DialogResult.OK Then
-                    If RMFnder_ofd.SelectedPath <> "" Then
-                        RMDir = RMFnder_ofd.SelectedPath
+                If RMFinder_fbd.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    If RMFinder_fbd.SelectedPath <> "" Then
+                        RMDir = RMFinder_fbd.SelectedPath
                     End If
                 Else
                     End
@@ -75,9 +75,9 @@ Public Class SelectMap
     End Sub
 
     Private Sub Browse_btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Browse_btn.Click
-        If RMFnder_ofd.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            If RMFnder_ofd.SelectedPath <> "" Then
-                RMDir = RMFnder_ofd.SelectedPath
+        If RMFinder_fbd.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            If RMFinder_fbd.SelectedPath <> "" Then
+                RMDir = RMFinder_fbd.SelectedPath
                 LoadMaps()
             End If
         End If

@@ -54,7 +54,7 @@ Public Class SelectMapTests
         UI.Run(Sub()
                    Dim picker As New Global.Capybara.SelectMap()
                    picker.RMDir = Path.Combine(found, "missing")
-                   picker.RMFnder_ofd.SelectedPath = found
+                   picker.RMFinder_fbd.SelectedPath = found
                    Dim prompt As Form = Nothing
                    UI.WhenModal(Sub(shown) Assert.Same(picker, shown),
                                 Sub(dialog)

@@ -37,8 +37,8 @@ Public Class EditorTests
                                 End Sub
                    insert(form.WaitToolStripMenuItem, "DoWait(1000)")
                    insert(form.EnterToolStripMenuItem, "DoKeys(kEnter)")
-                   insert(form.BaToolStripMenuItem, "DoKeys(kBksc)")
-                   insert(form.BackspaceToolStripMenuItem, "DoKeys(kHome)")
+                   insert(form.BackspaceToolStripMenuItem, "DoKeys(kBksc)")
+                   insert(form.HomeToolStripMenuItem, "DoKeys(kHome)")
                    insert(form.MoveMouseToolStripMenuItem, "MovCur(0,0)")
                    insert(form.StopTheScriptToolStripMenuItem, "<STOP>")
                    insert(form.DateAndTimeToolStripMenuItem, "#DatTime#")
